@@ -1,0 +1,161 @@
+Public Class FightForm
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' The shot timers are attached here by hand; also marking those handlers with Handles
+        ' would run each one twice per tick.
+        AddHandler tmrMoveShot1.Tick, AddressOf tmrMoveShot1_Tick
+        AddHandler tmrMoveShot2.Tick, AddressOf tmrMoveShot2_Tick
+    End Sub
+
+#Region " Declarations "
+    ''' <summary>
+    ''' Keys are polled on every movement tick rather than read from key events, so both players can
+    ''' hold keys at the same time.
+    ''' </summary>
+    Private Declare Function GetKeyState Lib "user32" (ByVal nVirtKey As Integer) As Short
+    Const KEY_TOGGLED As Int16 = &H1S
+    Const KEY_DOWN As Int16 = &H1000S
+
+    Dim formSurface As Graphics
+    Dim Color1 As New Pen(Color.Black, 15)
+    Dim Color2 As New Pen(Color.Black, 15)
+    Dim Eraser As New Pen(Color.White, 15)
+    Dim player1 As String
+    Dim player2 As String
+    Dim score1 As String
+    Dim score2 As String
+
+#End Region
+
+#Region " Functions & Subs "
+    ''' <summary>
+    ''' Only shooter 1 or 2 starts a timer. This runs every tick while the fire key is held; setting
+    ''' Enabled on a running timer leaves it running without restarting it.
+    ''' </summary>
+    Public Sub Shoot(ByVal shooter As Integer)
+        formSurface = CreateGraphics()
+        If shooter = 1 Then
+            tmrMoveShot1.Enabled = True
+        End If
+        If shooter = 2 Then
+            tmrMoveShot2.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub Hit(ByVal who As Integer)
+        Dim pwn As Integer
+        Randomize()
+        ' Rnd is below 1, so this gives 1 to 4; for example 0.99 gives Int(4.96) = 4.
+        pwn = Int(4 * Rnd() + 1)
+
+        If who = 2 Then
+            ' Scores are held as text and pass through Double, so "3" becomes "4".
+            score2 = CDbl(score2) + 1
+            Select Case pwn
+                Case 1
+                    MessageBox.Show(player2 & " complety pwns " & player1, "Pwnage")
+                Case 2
+                    MessageBox.Show(player2 & " gives " & player1 & " a swift kick in the pants.", "Pwnage")
+                Case 3
+                    MessageBox.Show(player2 & " shows " & player1 & " who wears the pants in this family.", "Pwnage")
+                Case 4
+                    MessageBox.Show(player2 & " takes " & player1 & " down to the very last city where the grass is green and the girls are pretty.", "Pwnage")
+            End Select
+        End If
+        If who = 1 Then
+            score1 = CDbl(score1) + 1
+            Select Case pwn
+                Case 1
+                    MessageBox.Show(player1 & " complety pwns " & player2, "Pwnage")
+                Case 2
+                    MessageBox.Show(player1 & " gives " & player2 & " a swift kick in the pants.", "Pwnage")
+                Case 3
+                    MessageBox.Show(player1 & " shows " & player2 & " who wears the pants in this family.", "Pwnage")
+                Case 4
+                    MessageBox.Show(player1 & " takes " & player2 & " down to the very last city where the grass is green and the girls are pretty.", "Pwnage")
+            End Select
+        End If
+
+        Passer.SetScore1(CInt(score1))
+        Passer.SetScore2(CInt(score2))
+        ' Hide does not raise Closed, so a hit returns to the main screen without the running-away
+        ' message.
+        Dim main As New TankFight
+        main.Show()
+        Me.Hide()
+    End Sub
+
+#End Region
+
+#Region " Events "
+    Private Sub tmrMove_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMove.Tick
+        Dim left1 As Integer
+        Dim left2 As Integer
+        ' Both direction branches step from the position read here, so holding both keys moves the
+        ' tank left by 5.
+        left1 = picTank1.Left
+        left2 = picTank2.Left
+        If GetKeyState(Keys.Right) And KEY_DOWN Then
+            ' The bound is checked before the 5-pixel step, so from the designer start of 184 the
+            ' tank stops at 429 on the right and -1 on the left.
+            If picTank1.Left < 425 Then
+                picTank1.Left = left1 + 5
+            End If
+        End If
+        If GetKeyState(Keys.Left) And KEY_DOWN Then
+            If picTank1.Left > 0 Then
+                picTank1.Left = left1 - 5
+            End If
+        End If
+        If GetKeyState(Keys.D) And KEY_DOWN Then
+            If picTank2.Left < 425 Then
+                picTank2.Left = left2 + 5
+            End If
+        End If
+        If GetKeyState(Keys.A) And KEY_DOWN Then
+            If picTank2.Left > 0 Then
+                picTank2.Left = left2 - 5
+            End If
+        End If
+        If GetKeyState(Keys.Up) And KEY_DOWN Then
+            Shoot(1)
+        End If
+        If GetKeyState(Keys.S) And KEY_DOWN Then
+            Shoot(2)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Only a real close reaches here, and it opens a fresh main screen itself.
+    ''' </summary>
+    Private Sub FightForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        MessageBox.Show("You are running away from a fight you weenies", "Weenies")
+
+        Dim main As New TankFight
+        main.Show()
+    End Sub
+
+    Private Sub FightForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        score1 = CStr(Passer.GetScore1)
+        score2 = CStr(Passer.GetScore2)
+        player1 = Passer.GetPlayer1
+        player2 = Passer.GetPlayer2
+        Color1 = Passer.GetColor1
+        Color2 = Passer.GetColor2
+
+        lblPlayer1.Text = player1
+        lblPlayer2.Text = player2
+        tmrMove.Enabled = True
+        ' tmrMove is already enabled in the designer; the shot timers start only through Shoot.
+        tmrShoot.Enabled = True
+    End Sub
+#End Region
+
+End Class

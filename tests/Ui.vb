@@ -1,0 +1,121 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the programs' forms as a user would: each test body runs on a new STA thread of its own,
+''' so the My.Forms default instances start fresh, in the folder that holds the placeholder files.
+''' </summary>
+Module Ui
+
+    Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Static
+
+    Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim worker As New System.Threading.Thread(Sub()
+                                     Try
+                                         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+                                         body()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                             f.Dispose()
+                                         Next
+                                     End Try
+                                 End Sub)
+        worker.SetApartmentState(System.Threading.ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then Throw New System.Reflection.TargetInvocationException(failure)
+    End Sub
+
+    ''' <summary>
+    ''' Starts a program through its own entry point, as its start command does, runs the check on
+    ''' its first window once that shows, then closes the window, which ends the program's run.
+    ''' </summary>
+    Sub Start(ByVal program As System.Reflection.Assembly, ByVal check As Action(Of Form))
+        Run(Sub()
+                Dim failure As Exception = Nothing
+                Dim clock As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler clock.Tick, Sub()
+                                           Dim main = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible)
+                                           If main Is Nothing Then Return
+                                           clock.Stop()
+                                           Try
+                                               check(main)
+                                           Catch ex As Exception
+                                               failure = ex
+                                           End Try
+                                           main.Close()
+                                       End Sub
+                clock.Start()
+                Dim entry = program.EntryPoint
+                entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, {New String() {}}))
+                If failure IsNot Nothing Then Throw failure
+            End Sub)
+    End Sub
+
+    ''' <summary>Raises a control's event (Click, MouseHover, ...) as a user's action would.</summary>
+    Sub Raise(ByVal target As Object, ByVal eventName As String)
+        target.GetType().GetMethod("On" & eventName, Flags, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Calls a form's own handler or method by name, with the usual (sender, e).</summary>
+    Function Handler(ByVal target As Object, ByVal name As String, Optional ByVal sender As Object = Nothing) As Object
+        Dim m = target.GetType().GetMethod(name, Flags)
+        If m.GetParameters().Length = 2 Then Return m.Invoke(target, {sender, EventArgs.Empty})
+        Return m.Invoke(target, Nothing)
+    End Function
+
+    Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, Flags).GetValue(target)
+    End Function
+
+    Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        target.GetType().GetField(name, Flags).SetValue(target, value)
+    End Sub
+
+    Function Visible(ByVal type As Type) As Form
+        Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType() Is type AndAlso f.Visible)
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers the modal dialogs (MessageBox, InputBox) that open while it is alive, one reply each in
+''' order: a button's text to click, or the text to type into an InputBox before OK (Nothing
+''' cancels it). It records each dialog's message.
+''' </summary>
+Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly replies As Queue(Of String)
+    Private WithEvents clock As New System.Windows.Forms.Timer With {.Interval = 20}
+
+    Sub New(ParamArray replies() As String)
+        Me.replies = New Queue(Of String)(replies)
+        clock.Start()
+    End Sub
+
+    Private Sub clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles clock.Tick
+        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If dialog Is Nothing Then Return
+        Dim message = dialog.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
+        Dim reply = If(replies.Count > 0, replies.Dequeue(), "OK")
+        Dim input = dialog.Controls.OfType(Of TextBox).FirstOrDefault()
+        If message IsNot Nothing Then
+            Texts.Add(CStr(message.GetValue(dialog)))
+        Else
+            Texts.Add(String.Join(" ", dialog.Controls.OfType(Of Label).Select(Function(l) l.Text)))
+        End If
+        If input IsNot Nothing Then
+            input.Text = reply
+            reply = If(reply Is Nothing, "Cancel", "OK")
+        End If
+        dialog.Controls.OfType(Of Button).First(Function(b) b.Text = reply).PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        clock.Dispose()
+    End Sub
+End Class

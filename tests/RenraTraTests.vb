@@ -8,4 +8,9 @@ Public Class RenraTraTests
                      Assert.Equal("What color is your bear?", colour.lblWhatColor.Text)
                  End Sub)
     End Sub
+
+    <Fact>
+    Sub ExitEndsProgram()
+        Ui.Ending("RenraTra.exe", "mnuExit_Click")
+    End Sub
 End Class

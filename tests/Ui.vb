@@ -6,7 +6,7 @@
 ''' </summary>
 Module Ui
 
-    Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Static
+    Public Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Static
 
     Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
@@ -66,6 +66,23 @@ Module Ui
         Return m.Invoke(target, Nothing)
     End Function
 
+    ''' <summary>
+    ''' Runs the program in the child process (see Child) with these steps and returns what its
+    ''' dialogs said; fails unless the program ends by itself within half a minute.
+    ''' </summary>
+    Function Ending(ByVal program As String, ParamArray steps() As String) As String
+        Dim info As New Diagnostics.ProcessStartInfo("mono", String.Join(" ", {"Tests.exe", program}.Concat(steps).Select(Function(a) """" & a & """"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        Using child = Diagnostics.Process.Start(info)
+            Dim output = child.StandardOutput.ReadToEndAsync()
+            Dim ended = child.WaitForExit(30000)
+            If Not ended Then child.Kill()
+            Assert.True(ended, "the program did not end")
+            Assert.Equal(0, child.ExitCode)
+            Return output.Result
+        End Using
+    End Function
+
     Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetField(name, Flags).GetValue(target)
     End Function
@@ -89,6 +106,7 @@ Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
+    Public Echo As Boolean
     Private ReadOnly replies As Queue(Of String)
     Private WithEvents clock As New System.Windows.Forms.Timer With {.Interval = 20}
 
@@ -108,6 +126,7 @@ Class Dialogs
         Else
             Texts.Add(String.Join(" ", dialog.Controls.OfType(Of Label).Select(Function(l) l.Text)))
         End If
+        If Echo Then Console.WriteLine(Texts.Last())
         If input IsNot Nothing Then
             input.Text = reply
             reply = If(reply Is Nothing, "Cancel", "OK")

@@ -1,0 +1,32 @@
+''' <summary>
+''' The child process for the endings (End, Application.Exit), which must never run in the test
+''' runner: "mono Tests.exe Program.exe step ..." starts the program through its own entry point
+''' and, once a window shows, runs each step in turn: a handler's name, called on the newest
+''' visible form that has it, or "=reply", the answer to the next dialog. Every dialog's message is
+''' written out. A program that outlives its steps keeps the child running until the test stops it.
+''' </summary>
+Module Child
+
+    Function Main(ByVal args() As String) As Integer
+        Dim program = System.Reflection.Assembly.LoadFrom(args(0))
+        Dim steps As New Queue(Of String)(args.Skip(1).Where(Function(s) Not s.StartsWith("=")))
+        Dim answers As New Dialogs(args.Skip(1).Where(Function(s) s.StartsWith("=")).Select(Function(s) s.Substring(1)).ToArray())
+        answers.Echo = True
+        Dim clock As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler clock.Tick, Sub()
+                                   If steps.Count = 0 Then Return
+                                   Dim name = steps.Peek()
+                                   Dim target = Application.OpenForms.Cast(Of Form).LastOrDefault(
+                                       Function(f) f.Visible AndAlso f.GetType().GetMethod(name, Ui.Flags) IsNot Nothing)
+                                   If target Is Nothing Then Return
+                                   steps.Dequeue()
+                                   clock.Stop()
+                                   Ui.Handler(target, name)
+                                   clock.Start()
+                               End Sub
+        clock.Start()
+        Dim entry = program.EntryPoint
+        entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, {New String() {}}))
+        Return 0
+    End Function
+End Module

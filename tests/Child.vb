@@ -2,7 +2,8 @@
 ''' The child process for the endings (End, Application.Exit), which must never run in the test
 ''' runner: "mono Tests.exe Program.exe step ..." starts the program through its own entry point
 ''' and, once a window shows, runs each step in turn: a handler's name, called on the newest
-''' visible form that has it, or "=reply", the answer to the next dialog. Every dialog's message is
+''' visible form that has it, "control.Property=value", set on the newest visible form that has
+''' that control, or "=reply", the answer to the next dialog. Every dialog's message is
 ''' written out. A program that outlives its steps keeps the child running until the test stops it.
 ''' </summary>
 Module Child
@@ -15,13 +16,19 @@ Module Child
         Dim clock As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler clock.Tick, Sub()
                                    If steps.Count = 0 Then Return
-                                   Dim name = steps.Peek()
+                                   Dim name = steps.Peek().Split("."c)(0)
                                    Dim target = Application.OpenForms.Cast(Of Form).LastOrDefault(
-                                       Function(f) f.Visible AndAlso f.GetType().GetMethod(name, Ui.Flags) IsNot Nothing)
+                                       Function(f) f.Visible AndAlso (f.GetType().GetMethod(name, Ui.Flags) IsNot Nothing OrElse f.GetType().GetProperty(name, Ui.Flags) IsNot Nothing))
                                    If target Is Nothing Then Return
-                                   steps.Dequeue()
                                    clock.Stop()
-                                   Ui.Handler(target, name)
+                                   If steps.Peek().Contains("=") Then
+                                       Dim setting = steps.Dequeue().Split("."c, "="c)
+                                       Dim control = Ui.Field(target, setting(0))
+                                       Dim [property] = control.GetType().GetProperty(setting(1))
+                                       [property].SetValue(control, Convert.ChangeType(setting(2), [property].PropertyType))
+                                   Else
+                                       Ui.Handler(target, steps.Dequeue())
+                                   End If
                                    clock.Start()
                                End Sub
         clock.Start()

@@ -83,7 +83,10 @@ Module Ui
         End Using
     End Function
 
+    ''' <summary>A form's field, or a WithEvents member (which VB makes a property).</summary>
     Function Field(ByVal target As Object, ByVal name As String) As Object
+        Dim member = target.GetType().GetProperty(name, Flags)
+        If member IsNot Nothing Then Return member.GetValue(target)
         Return target.GetType().GetField(name, Flags).GetValue(target)
     End Function
 

@@ -126,110 +126,133 @@ Public Class Form6
         If (txtEnterName.Text.ToUpper = QB.ToUpper) Or txtEnterName.Text.ToUpper = "Manning".ToUpper Then
             txtQB.Text = QB
             correctplayer()
+            txtQB.BackColor = Color.Blue
+            txtQB.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = HB1.ToUpper) Or txtEnterName.Text.ToUpper = "Rhodes".ToUpper Then
             txtHB1.Text = HB1
             correctplayer()
+            txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = WR.ToUpper) Or txtEnterName.Text.ToUpper = "Harrison".ToUpper Then
             txtWR.Text = WR
             correctplayer()
+            txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = WR2.ToUpper) Or txtEnterName.Text.ToUpper = "Wayne".ToUpper Then
             txtWR2.Text = WR2
             correctplayer()
+            txtWR2.BackColor = Color.Blue
             txtWR2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = TE.ToUpper) Or txtEnterName.Text.ToUpper = "Clark".ToUpper Then
             txtTE.Text = TE
             correctplayer()
+            txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = TE2.ToUpper) Or txtEnterName.Text.ToUpper = "Utecht".ToUpper Then
             txtTE2.Text = TE2
             correctplayer()
+            txtTE2.BackColor = Color.Blue
             txtTE2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = LT.ToUpper) Or txtEnterName.Text.ToUpper = "Glenn".ToUpper Then
             txtLT.Text = LT
             correctplayer()
+            txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = LG.ToUpper) Or txtEnterName.Text.ToUpper = "Gandy".ToUpper Then
             txtLG.Text = LG
             correctplayer()
+            txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = C.ToUpper) Or txtEnterName.Text.ToUpper = "Saturday".ToUpper Then
             txtC.Text = C
             correctplayer()
+            txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = RG.ToUpper) Or txtEnterName.Text.ToUpper = "Scott".ToUpper Then
             txtRG.Text = RG
             correctplayer()
+            txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = RT.ToUpper) Or txtEnterName.Text.ToUpper = "Diem".ToUpper Then
             txtRT.Text = RT
             correctplayer()
+            txtRT.BackColor = Color.Blue
             txtRT.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = DE1.ToUpper) Or txtEnterName.Text.ToUpper = "Mathis".ToUpper Then
             txtDE1.Text = DE1
             correctplayer()
+            txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = DT1.ToUpper) Or txtEnterName.Text.ToUpper = "McFarland".ToUpper Then
             txtDT1.Text = DT1
             correctplayer()
+            txtDT1.BackColor = Color.Blue
             txtDT1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = DT2.ToUpper) Or txtEnterName.Text.ToUpper = "Brock".ToUpper Then
             txtDT2.Text = DT2
             correctplayer()
+            txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = DE2.ToUpper) Or txtEnterName.Text.ToUpper = "Freeney".ToUpper Then
             txtDE2.Text = DE2
             correctplayer()
+            txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = OLB1.ToUpper) Or txtEnterName.Text.ToUpper = "Gardner".ToUpper Then
             txtOLB1.Text = OLB1
             correctplayer()
+            txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = MLB.ToUpper) Or txtEnterName.Text.ToUpper = "Brackett".ToUpper Then
             txtMLB.Text = MLB
             correctplayer()
+            txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = OLB2.ToUpper) Or txtEnterName.Text.ToUpper = "June".ToUpper Then
             txtOLB2.Text = OLB2
             correctplayer()
+            txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = CB1.ToUpper) Or txtEnterName.Text.ToUpper = "Harper".ToUpper Then
             txtCB1.Text = CB1
             correctplayer()
+            txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = S1.ToUpper) Or txtEnterName.Text.ToUpper = "Sanders".ToUpper Then
             txtS1.Text = S1
             correctplayer()
+            txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = S2.ToUpper) Or txtEnterName.Text.ToUpper = "Bethea".ToUpper Then
             txtS2.Text = S2
             correctplayer()
+            txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
         If (txtEnterName.Text.ToUpper = CB2.ToUpper) Or txtEnterName.Text.ToUpper = "David".ToUpper Then
             txtCB2.Text = CB2
             correctplayer()
+            txtCB2.BackColor = Color.Blue
             txtCB2.ForeColor = Color.White
         End If
         ' The score label refreshes after every keystroke, including the nested call raised by

@@ -20,6 +20,10 @@ Public Class frmBingo_Game
     ''' An upper bound of 24 gives 25 elements, indexed 0 through 24.
     ''' </summary>
     Private GameButton(24) As TileClicked
+    ''' <summary>
+    ''' Draws made on the current card; mnuNew_Card sets it back to 0.
+    ''' </summary>
+    Private DrawCounter As Integer
     ' Create structure to hold information about a button 
     Structure ButtonDrawn
         ''' <summary>
@@ -58,6 +62,12 @@ Public Class frmBingo_Game
         ' can be used.
         btnDraw.Enabled = True
         btnBINGO.Enabled = True
+        ' A new card starts a fresh draw of the 75 numbers, with no markers but the free centre.
+        ReDim GameButton(24)
+        GameButton(12).HasMarker = True
+        ReDim SubGameButton(75)
+        DrawCounter = 0
+        lblCalled.Text = Nothing
 
         'call SUB GetFiveDifferentRandomIntegers
         GetFiveDifferentRandomIntegers(1, 15, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
@@ -255,6 +265,7 @@ Public Class frmBingo_Game
         If btnDraw.Text = ("B" + btnB1.Text) Then
             ' red.bmp is also a relative path, and it is loaded again on every matching click.
             btnB1.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(0).HasMarker = True
         End If
     End Sub
 
@@ -271,6 +282,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("B" + btnB2.Text) Then
             btnB2.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(1).HasMarker = True
         End If
     End Sub
 
@@ -283,6 +295,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("B" + btnB3.Text) Then
             btnB3.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(2).HasMarker = True
         End If
     End Sub
 
@@ -295,6 +308,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("B" + btnB4.Text) Then
             btnB4.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(3).HasMarker = True
         End If
     End Sub
 
@@ -307,6 +321,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("B" + btnB5.Text) Then
             btnB5.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(4).HasMarker = True
         End If
     End Sub
 
@@ -319,6 +334,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("G" + btnG1.Text) Then
             btnG1.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(15).HasMarker = True
         End If
     End Sub
 
@@ -331,6 +347,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("G" + btnG2.Text) Then
             btnG2.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(16).HasMarker = True
         End If
     End Sub
 
@@ -343,6 +360,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("G" + btnG3.Text) Then
             btnG3.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(17).HasMarker = True
         End If
     End Sub
 
@@ -355,6 +373,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("G" + btnG4.Text) Then
             btnG4.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(18).HasMarker = True
         End If
     End Sub
 
@@ -367,6 +386,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("G" + btnG5.Text) Then
             btnG5.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(19).HasMarker = True
         End If
     End Sub
 
@@ -379,6 +399,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("I" + btnI2.Text) Then
             btnI2.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(6).HasMarker = True
         End If
     End Sub
     Private Sub btnI1_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnI1.Click
@@ -390,6 +411,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("I" + btnI1.Text) Then
             btnI1.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(5).HasMarker = True
         End If
     End Sub
 
@@ -402,6 +424,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("I" + btnI3.Text) Then
             btnI3.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(7).HasMarker = True
         End If
     End Sub
 
@@ -414,6 +437,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("I" + btnI4.Text) Then
             btnI4.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(8).HasMarker = True
         End If
     End Sub
 
@@ -426,6 +450,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("I" + btnI5.Text) Then
             btnI5.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(9).HasMarker = True
         End If
     End Sub
 
@@ -438,6 +463,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("N" + btnN1.Text) Then
             btnN1.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(10).HasMarker = True
         End If
     End Sub
 
@@ -450,6 +476,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("N" + btnN2.Text) Then
             btnN2.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(11).HasMarker = True
         End If
     End Sub
 
@@ -462,6 +489,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("N" + btnN4.Text) Then
             btnN4.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(13).HasMarker = True
         End If
     End Sub
 
@@ -474,6 +502,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("N" + btnN5.Text) Then
             btnN5.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(14).HasMarker = True
         End If
     End Sub
 
@@ -486,6 +515,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("O" + btnO1.Text) Then
             btnO1.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(20).HasMarker = True
         End If
     End Sub
 
@@ -498,6 +528,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("O" + btnO2.Text) Then
             btnO2.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(21).HasMarker = True
         End If
     End Sub
 
@@ -510,6 +541,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("O" + btnO3.Text) Then
             btnO3.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(22).HasMarker = True
         End If
     End Sub
 
@@ -522,6 +554,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("O" + btnO4.Text) Then
             btnO4.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(23).HasMarker = True
         End If
     End Sub
 
@@ -534,6 +567,7 @@ Public Class frmBingo_Game
         'Button Clicked
         If btnDraw.Text = ("O" + btnO5.Text) Then
             btnO5.Image = System.Drawing.Image.FromFile("red.bmp")
+            GameButton(24).HasMarker = True
         End If
     End Sub
 
@@ -618,16 +652,16 @@ Public Class frmBingo_Game
             'Test G - Column for bingo
         ElseIf GameButton(15).HasMarker And GameButton(16).HasMarker And _
             GameButton(17).HasMarker And GameButton(18).HasMarker And _
-            GameButton(9).HasMarker Then
+            GameButton(19).HasMarker Then
             MessageBox.Show("Congratulations.  You have won BINGO.  Winning cards " & _
             "must be validated by the Tooth Fairy and conform to her game rules.  " & _
             "Prizes can be redeemed at either The, North Pole or Nowhere, USA in " & _
             "the next fraction of a second.  All BINGO winners must have an excellent " & _
             "sense of humor.  Always remember to PLAY RESPONSIBLY.")
             'Test O - Column for bingo
-        ElseIf ButtonWasDrawn(20) And ButtonWasDrawn(21) And _
-            ButtonWasDrawn(22) And ButtonWasDrawn(23) And _
-            ButtonWasDrawn(24) Then
+        ElseIf GameButton(20).HasMarker And GameButton(21).HasMarker And _
+            GameButton(22).HasMarker And GameButton(23).HasMarker And _
+            GameButton(24).HasMarker Then
             MessageBox.Show("Congratulations.  You have won BINGO.  Winning cards " & _
             "must be validated by the Tooth Fairy and conform to her game rules.  " & _
             "Prizes can be redeemed at either The, North Pole or Nowhere, USA in " & _
@@ -661,13 +695,8 @@ Public Class frmBingo_Game
         MaximumSubscript = 75
         ' Set the maximum for the array
 
-        Static SubscriptUsed(MaximumSubscript - 1) As Boolean
-        ' Create static array SubscriptUsed
-
         '******************************************************************************
 
-        Dim DrawCounter As Integer
-        'Create conter variable
         DrawCounter += 1
         If DrawCounter > 40 Then
             ' Increase the counter by one every time the draw button is clicked until
@@ -684,16 +713,16 @@ Public Class frmBingo_Game
         Randomize()
         ' Rnd returns at least 0 and less than 1, so Int(Rnd() * 75) yields 0 to 74; for example
         ' 0.5 gives 37. The loop below redraws until it finds a subscript not yet flagged, and the
-        ' flag is then set, so each subscript is called at most once. The flags are Static, so
-        ' they outlive each click, and nothing here clears them for a new card.
+        ' flag is then set, so each subscript is called at most once on a card. mnuNew_Card clears
+        ' the flags, and after 40 draws Draw is disabled, so a free subscript is always left.
         RandomSubscript = Int(Rnd() * MaximumSubscript)
         'Set random subscript to random integer
-        While SubscriptUsed(RandomSubscript) = True
+        While SubGameButton(RandomSubscript).HasBeenDrawn = True
             'while subscriptUsed = true then
             RandomSubscript = Int(Rnd() * MaximumSubscript)
         End While
         'end while
-        SubscriptUsed(RandomSubscript) = True
+        SubGameButton(RandomSubscript).HasBeenDrawn = True
 
         ' The five cases split subscripts 0 to 74 into blocks of fifteen. These blocks match the
         ' card columns built in mnuNew_Card: B 1 to 15, I 16 to 30, N 31 to 45, G 46 to 60 and O

@@ -54,6 +54,15 @@ Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>Lets the program's own timers run for a while.</summary>
+    Sub Pump(Optional ByVal milliseconds As Integer = 100)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            Application.DoEvents()
+            System.Threading.Thread.Sleep(5)
+        End While
+    End Sub
+
     ''' <summary>Raises a control's event (Click, MouseHover, ...) as a user's action would.</summary>
     Sub Raise(ByVal target As Object, ByVal eventName As String)
         target.GetType().GetMethod("On" & eventName, Flags, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})

@@ -32,8 +32,8 @@ Public Class Arena
         Dim mybet As Integer
         Dim myodds, enemyodds As Integer
         ' Rnd is in [0,1), so 100*Rnd()+1 lies in [1,101) and CInt rounds it to 1..101. For
-        ' example, 100.6 becomes 101.
-        myodds = CInt(100 * Rnd() + 1)
+        ' example, 100.6 becomes 101. The weapon held adds its bonus to your odds.
+        myodds = UpgradesOddsCalculator(CInt(100 * Rnd() + 1))
         enemyodds = CInt(100 * Rnd() + 1)
         ' Static locals keep wins and rank across clicks for the life of the form.
         Static yourwins As Integer

@@ -2,8 +2,9 @@
 ''' The child process for the endings (End, Application.Exit), which must never run in the test
 ''' runner: "mono Tests.exe Program.exe step ..." starts the program through its own entry point
 ''' and, once a window shows, runs each step in turn: a handler's name, called on the newest
-''' visible form that has it, "control.Property=value" or "field=value", set on the newest visible
-''' form that has that control or field, or "=reply", the answer to the next dialog. Every dialog's
+''' visible form that has it, "control.Event", raised on a control of the newest visible form that
+''' has it, "control.Property=value" or "field=value", set likewise, or "=reply", the answer to the
+''' next dialog. Every dialog's
 ''' message is written out. A program that outlives its steps keeps the child running until the
 ''' test stops it. A child started again by Application.Restart only writes "restarted".
 ''' </summary>
@@ -27,7 +28,10 @@ Module Child
                                        Function(f) f.Visible AndAlso f.GetType().GetMember(name, Ui.Flags).Any())
                                    If target Is Nothing Then Return
                                    clock.Stop()
-                                   If steps.Peek().Contains(".") Then
+                                   If steps.Peek().Contains(".") AndAlso Not steps.Peek().Contains("=") Then
+                                       Dim raising = steps.Dequeue().Split("."c)
+                                       Ui.Raise(Ui.Field(target, raising(0)), raising(1))
+                                   ElseIf steps.Peek().Contains(".") Then
                                        Dim setting = steps.Dequeue().Split("."c, "="c)
                                        Dim control = Ui.Field(target, setting(0))
                                        Dim [property] = control.GetType().GetProperty(setting(1))

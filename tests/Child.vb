@@ -24,7 +24,7 @@ Module Child
         AddHandler clock.Tick, Sub()
                                    If steps.Count = 0 Then Return
                                    Dim name = steps.Peek().Split("."c, "="c)(0)
-                                   Dim target = Application.OpenForms.Cast(Of Form).LastOrDefault(
+                                   Dim target = Ui.Forms().LastOrDefault(
                                        Function(f) f.Visible AndAlso f.GetType().GetMember(name, Ui.Flags).Any())
                                    If target Is Nothing Then Return
                                    clock.Stop()

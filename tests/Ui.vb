@@ -17,7 +17,7 @@ Module Ui
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
-                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                         For Each f As Form In Forms()
                                              f.Dispose()
                                          Next
                                      End Try
@@ -30,22 +30,30 @@ Module Ui
 
     ''' <summary>
     ''' Starts a program through its own entry point, as its start command does, runs the check on
-    ''' its first window once that shows, then closes the window, which ends the program's run.
+    ''' its first window once that shows, then disposes of the window, which ends the program's run
+    ''' without its closing events (some of which end the whole process).
     ''' </summary>
     Sub Start(ByVal program As System.Reflection.Assembly, ByVal check As Action(Of Form))
+        Start(program, Sub(main, said) check(main))
+    End Sub
+
+    ''' <summary>As above, answering the dialogs that the program opens first with these replies.</summary>
+    Sub Start(ByVal program As System.Reflection.Assembly, ByVal check As Action(Of Form, List(Of String)), ParamArray replies() As String)
         Run(Sub()
                 Dim failure As Exception = Nothing
+                Dim answers As New Dialogs(replies)
                 Dim clock As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler clock.Tick, Sub()
-                                           Dim main = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible)
-                                           If main Is Nothing Then Return
+                                           Dim main = Ui.Forms().FirstOrDefault(Function(f) f.Visible AndAlso Not f.Modal)
+                                           If main Is Nothing OrElse answers.Waiting Then Return
                                            clock.Stop()
+                                           answers.Dispose()
                                            Try
-                                               check(main)
+                                               check(main, answers.Texts)
                                            Catch ex As Exception
                                                failure = ex
                                            End Try
-                                           main.Close()
+                                           main.Dispose()
                                        End Sub
                 clock.Start()
                 Dim entry = program.EntryPoint
@@ -53,6 +61,11 @@ Module Ui
                 If failure IsNot Nothing Then Throw failure
             End Sub)
     End Sub
+
+    ''' <summary>The open forms of this thread (a test's own program), newest last.</summary>
+    Function Forms() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList()
+    End Function
 
     ''' <summary>Lets the program's own timers run for a while.</summary>
     Sub Pump(Optional ByVal milliseconds As Integer = 100)
@@ -104,15 +117,16 @@ Module Ui
     End Sub
 
     Function Visible(ByVal type As Type) As Form
-        Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType() Is type AndAlso f.Visible)
+        Return Ui.Forms().LastOrDefault(Function(f) f.GetType() Is type AndAlso f.Visible)
     End Function
 
 End Module
 
 ''' <summary>
-''' Answers the modal dialogs (MessageBox, InputBox) that open while it is alive, one reply each in
-''' order: a button's text to click, or the text to type into an InputBox before OK (Nothing
-''' cancels it). It records each dialog's message.
+''' Answers the modal dialogs that open while it is alive, one reply each in order: for a MessageBox
+''' the text of the button to click; for an InputBox the text to type before OK (Nothing cancels);
+''' for a ColorDialog the name of the colour to pick before OK; for a file dialog the file's path.
+''' It records each dialog's message (an InputBox's prompt).
 ''' </summary>
 Class Dialogs
     Implements IDisposable
@@ -127,24 +141,41 @@ Class Dialogs
         clock.Start()
     End Sub
 
+    ''' <summary>True while a reply is left or a dialog is open.</summary>
+    ReadOnly Property Waiting As Boolean
+        Get
+            Return replies.Count > 0 OrElse Ui.Forms().Any(Function(f) f.Modal AndAlso f.Visible)
+        End Get
+    End Property
+
     Private Sub clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles clock.Tick
-        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        Dim dialog = Ui.Forms().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If dialog Is Nothing Then Return
         Dim message = dialog.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
         Dim reply = If(replies.Count > 0, replies.Dequeue(), "OK")
-        Dim input = dialog.Controls.OfType(Of TextBox).FirstOrDefault()
+        Dim controls = Descendants(dialog).ToList()
+        Dim swatches = controls.Where(Function(c) c.GetType().Name = "SmallColorControl").ToList()
+        Dim input = controls.FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso DirectCast(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
         If message IsNot Nothing Then
             Texts.Add(CStr(message.GetValue(dialog)))
         Else
             Texts.Add(String.Join(" ", dialog.Controls.OfType(Of Label).Select(Function(l) l.Text)))
         End If
         If Echo Then Console.WriteLine(Texts.Last())
-        If input IsNot Nothing Then
+        If swatches.Any() Then
+            Dim picked = swatches.FirstOrDefault(Function(c) DirectCast(Ui.Field(c, "InternalColor"), Color).ToArgb() = Color.FromName(reply).ToArgb())
+            If picked IsNot Nothing Then Ui.Raise(picked, "Click")
+            reply = "OK"
+        ElseIf input IsNot Nothing Then
             input.Text = reply
-            reply = If(reply Is Nothing, "Cancel", "OK")
+            reply = If(reply Is Nothing, "Cancel", controls.OfType(Of Button).First(Function(b) {"OK", "Save", "Open"}.Contains(b.Text)).Text)
         End If
-        dialog.Controls.OfType(Of Button).First(Function(b) b.Text = reply).PerformClick()
+        controls.OfType(Of Button).First(Function(b) b.Text = reply).PerformClick()
     End Sub
+
+    Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         clock.Dispose()

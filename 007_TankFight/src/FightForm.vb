@@ -29,6 +29,11 @@ Public Class FightForm
     Dim player2 As String
     Dim score1 As String
     Dim score2 As String
+    ''' <summary>
+    ''' The tip of each shot in flight; Empty while that player has no shot on the field.
+    ''' </summary>
+    Dim shot1 As Point
+    Dim shot2 As Point
 
 #End Region
 
@@ -94,6 +99,54 @@ Public Class FightForm
 #End Region
 
 #Region " Events "
+    ''' <summary>
+    ''' Moves tank 1's shot up one step: the last step is erased and the next drawn in player 1's
+    ''' colour. A shot that meets tank 2 is a hit; one that leaves the field ends.
+    ''' </summary>
+    Private Sub tmrMoveShot1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        If shot1.IsEmpty Then
+            shot1 = New Point(picTank1.Left + picTank1.Width \ 2, picTank1.Top)
+        Else
+            formSurface.DrawLine(Eraser, shot1.X, shot1.Y, shot1.X, shot1.Y + 10)
+        End If
+        shot1.Y = shot1.Y - 5
+        If shot1.Y < 0 Then
+            tmrMoveShot1.Enabled = False
+            shot1 = Point.Empty
+        ElseIf shot1.Y <= picTank2.Bottom And shot1.X >= picTank2.Left And shot1.X <= picTank2.Right Then
+            ' The fight is over: nothing moves or fires while the hit is shown.
+            tmrMoveShot1.Enabled = False
+            tmrMove.Enabled = False
+            shot1 = Point.Empty
+            Hit(1)
+        Else
+            formSurface.DrawLine(Color1, shot1.X, shot1.Y, shot1.X, shot1.Y + 10)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Moves tank 2's shot down one step, as tmrMoveShot1_Tick does for tank 1.
+    ''' </summary>
+    Private Sub tmrMoveShot2_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        If shot2.IsEmpty Then
+            shot2 = New Point(picTank2.Left + picTank2.Width \ 2, picTank2.Bottom)
+        Else
+            formSurface.DrawLine(Eraser, shot2.X, shot2.Y - 10, shot2.X, shot2.Y)
+        End If
+        shot2.Y = shot2.Y + 5
+        If shot2.Y > ClientSize.Height Then
+            tmrMoveShot2.Enabled = False
+            shot2 = Point.Empty
+        ElseIf shot2.Y >= picTank1.Top And shot2.X >= picTank1.Left And shot2.X <= picTank1.Right Then
+            tmrMoveShot2.Enabled = False
+            tmrMove.Enabled = False
+            shot2 = Point.Empty
+            Hit(2)
+        Else
+            formSurface.DrawLine(Color2, shot2.X, shot2.Y - 10, shot2.X, shot2.Y)
+        End If
+    End Sub
+
     Private Sub tmrMove_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMove.Tick
         Dim left1 As Integer
         Dim left2 As Integer

@@ -20,6 +20,8 @@ Module Ui
                                          For Each f As Form In Forms()
                                              f.Dispose()
                                          Next
+                                         ' The windows' last events are handled here, not by the next test's thread.
+                                         Pump(200)
                                      End Try
                                  End Sub)
         worker.SetApartmentState(System.Threading.ApartmentState.STA)
@@ -45,7 +47,7 @@ Module Ui
                 Dim clock As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler clock.Tick, Sub()
                                            Dim main = Ui.Forms().FirstOrDefault(Function(f) f.Visible AndAlso Not f.Modal)
-                                           If main Is Nothing OrElse answers.Waiting Then Return
+                                           If main Is Nothing OrElse answers.Waiting OrElse answers.Texts.Count < replies.Length Then Return
                                            clock.Stop()
                                            answers.Dispose()
                                            Try
@@ -53,7 +55,9 @@ Module Ui
                                            Catch ex As Exception
                                                failure = ex
                                            End Try
-                                           main.Dispose()
+                                           For Each f In Forms()
+                                               f.Dispose()
+                                           Next
                                        End Sub
                 clock.Start()
                 Dim entry = program.EntryPoint
@@ -93,15 +97,36 @@ Module Ui
     ''' dialogs said; fails unless the program ends by itself within half a minute.
     ''' </summary>
     Function Ending(ByVal program As String, ParamArray steps() As String) As String
+        Return Ending(program, Nothing, steps)
+    End Function
+
+    ''' <summary>
+    ''' As above; once the child writes "ready" (the step "!ready"), play runs (holding keys, say)
+    ''' and may signal the child's "?" steps by writing lines to its standard input.
+    ''' </summary>
+    Function Ending(ByVal program As String, ByVal play As Action(Of IO.TextWriter), ParamArray steps() As String) As String
         Dim info As New Diagnostics.ProcessStartInfo("mono", String.Join(" ", {"Tests.exe", program}.Concat(steps).Select(Function(a) """" & a & """"))) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         Using child = Diagnostics.Process.Start(info)
+            Dim said As New Text.StringBuilder
+            If play IsNot Nothing Then
+                Dim ready = Threading.Tasks.Task.Run(Sub()
+                                                         Dim line = child.StandardOutput.ReadLine()
+                                                         While line IsNot Nothing AndAlso line <> "ready"
+                                                             said.AppendLine(line)
+                                                             line = child.StandardOutput.ReadLine()
+                                                         End While
+                                                     End Sub)
+                Assert.True(ready.Wait(30000), "the program did not get ready")
+                play(child.StandardInput)
+                child.StandardInput.Flush()
+            End If
             Dim output = child.StandardOutput.ReadToEndAsync()
             Dim ended = child.WaitForExit(30000)
             If Not ended Then child.Kill()
             Assert.True(ended, "the program did not end")
             Assert.Equal(0, child.ExitCode)
-            Return output.Result
+            Return said.ToString() & output.Result
         End Using
     End Function
 
@@ -141,10 +166,10 @@ Class Dialogs
         clock.Start()
     End Sub
 
-    ''' <summary>True while a reply is left or a dialog is open.</summary>
+    ''' <summary>True while a dialog is open.</summary>
     ReadOnly Property Waiting As Boolean
         Get
-            Return replies.Count > 0 OrElse Ui.Forms().Any(Function(f) f.Modal AndAlso f.Visible)
+            Return Ui.Forms().Any(Function(f) f.Modal AndAlso f.Visible)
         End Get
     End Property
 
@@ -161,7 +186,7 @@ Class Dialogs
         Else
             Texts.Add(String.Join(" ", dialog.Controls.OfType(Of Label).Select(Function(l) l.Text)))
         End If
-        If Echo Then Console.WriteLine(Texts.Last())
+        If Echo Then Console.WriteLine(Texts.Last()) : Console.Out.Flush()
         If swatches.Any() Then
             Dim picked = swatches.FirstOrDefault(Function(c) DirectCast(Ui.Field(c, "InternalColor"), Color).ToArgb() = Color.FromName(reply).ToArgb())
             If picked IsNot Nothing Then Ui.Raise(picked, "Click")

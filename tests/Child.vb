@@ -32,7 +32,7 @@ Module Child
                                                             line = Console.ReadLine()
                                                         End While
                                                     End Sub) With {.IsBackground = True}
-        listener.Start()
+        If args.Contains("?") Then listener.Start()
         Dim clock As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler clock.Tick, Sub()
                                    If steps.Count = 0 OrElse answers.Waiting OrElse answers.Texts.Count < answered.Peek() Then Return

@@ -119,12 +119,12 @@ Module Ui
                                                      End Sub)
                 Assert.True(ready.Wait(30000), "the program did not get ready")
                 play(child.StandardInput)
-                child.StandardInput.Flush()
             End If
+            child.StandardInput.Close()
             Dim output = child.StandardOutput.ReadToEndAsync()
             Dim ended = child.WaitForExit(30000)
             If Not ended Then child.Kill()
-            Assert.True(ended, "the program did not end")
+            Assert.True(ended, "the program did not end: " & info.Arguments & " It said: " & said.ToString() & output.Result)
             Assert.Equal(0, child.ExitCode)
             Return said.ToString() & output.Result
         End Using

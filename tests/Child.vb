@@ -34,7 +34,10 @@ Module Child
                                                     End Sub) With {.IsBackground = True}
         If args.Contains("?") Then listener.Start()
         Dim clock As New System.Windows.Forms.Timer With {.Interval = 100}
+        Dim seen = 0
         AddHandler clock.Tick, Sub()
+                                   ' A step waits one tick more after a dialog is answered, for the code that opened it to go on.
+                                   If answers.Texts.Count <> seen Then seen = answers.Texts.Count : Return
                                    If steps.Count = 0 OrElse answers.Waiting OrElse answers.Texts.Count < answered.Peek() Then Return
                                    If steps.Peek() = "?" Then
                                        Dim signal As String = Nothing

@@ -36,10 +36,10 @@ Public Class TankFightTests
 
     <Fact>
     Sub ShotThatReachesTheOtherTankScoresAndShowsMainScreen()
-        Dim up = Duel(Sub(signal) Hold("Up", 150))
+        Dim up = Duel(Sub(signal) Hold("Up", 400))
         Assert.Matches("Ann (complety pwns|gives|shows|takes) Bob", up(0))
         Assert.Equal("Ann 1 Bob 0", up(1))
-        Dim down = Duel(Sub(signal) Hold("s", 150))
+        Dim down = Duel(Sub(signal) Hold("s", 400))
         Assert.Matches("Bob (complety pwns|gives|shows|takes) Ann", down(0))
         Assert.Equal("Ann 0 Bob 1", down(1))
     End Sub
@@ -49,12 +49,12 @@ Public Class TankFightTests
         ' Held long enough, both tanks stop at the same edge, lined up again for a hit.
         Dim left = Duel(Sub(signal)
                             Hold("Left a", 1500)
-                            Hold("Up", 150)
+                            Hold("Up", 400)
                         End Sub)
         Assert.Equal("Ann 1 Bob 0", left(1))
         Dim right = Duel(Sub(signal)
                              Hold("Right d", 1500)
-                             Hold("s", 150)
+                             Hold("s", 400)
                          End Sub)
         Assert.Equal("Ann 0 Bob 1", right(1))
     End Sub
@@ -63,7 +63,7 @@ Public Class TankFightTests
     Sub ShotThatMissesLeavesTheFieldAndClosingTheFieldRunsAway()
         Dim apart = Duel(Sub(signal)
                              Hold("a", 1500)
-                             Hold("Up", 150)
+                             Hold("Up", 400)
                              Threading.Thread.Sleep(1500)
                              signal.WriteLine("close")
                          End Sub, "?", "Close")

@@ -6,9 +6,9 @@
 ''' has it, "control.Property=value" or "field=value", set likewise, "=reply", the answer to the
 ''' next dialog, "!text", written out once the steps before it are done, "#control", whose text is
 ''' written out from the newest visible form that has it, or "?", which waits for a line on
-''' standard input. No step runs while a dialog is open. Every dialog's
-''' message is written out. A program that outlives its steps keeps the child running until the
-''' test stops it. A child started again by Application.Restart only writes "restarted".
+''' standard input. No step runs while a dialog is open. Every dialog's message is written out. A
+''' program that outlives its steps keeps the child running until the test stops it. A child
+''' started again by Application.Restart only writes "restarted".
 ''' </summary>
 Module Child
 

@@ -20,8 +20,6 @@ Module Ui
                                          For Each f As Form In Forms()
                                              f.Dispose()
                                          Next
-                                         ' The windows' last events are handled here, not by the next test's thread.
-                                         Pump(200)
                                      End Try
                                  End Sub)
         worker.SetApartmentState(System.Threading.ApartmentState.STA)

@@ -114,9 +114,13 @@ Public Class BingoTests
                              Next
                              Assert.Empty(answers.Texts)
                              Assert.True(card.btnDraw.Enabled)
+                             Dim called = card.lblCalled.Text
+                             Dim last = card.btnDraw.Text
                              card.btnDraw.PerformClick()
                              Assert.Equal({"Please start a new game."}, answers.Texts)
                              Assert.False(card.btnDraw.Enabled)
+                             Assert.Equal(called, card.lblCalled.Text)
+                             Assert.Equal(last, card.btnDraw.Text)
                          End Using
                          card.mnuNew_Card.PerformClick()
                          Assert.True(card.btnDraw.Enabled)

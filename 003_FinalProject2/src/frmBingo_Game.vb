@@ -705,6 +705,7 @@ Public Class frmBingo_Game
             ' Display that a new game must be started
             btnDraw.Enabled = False
             ' Disable the draw button when new game is needed
+            Exit Sub
         End If
         ' The center tile's dog changes on every draw, before the new number is picked.
         ChangeDog(Button1)
@@ -714,7 +715,7 @@ Public Class frmBingo_Game
         ' Rnd returns at least 0 and less than 1, so Int(Rnd() * 75) yields 0 to 74; for example
         ' 0.5 gives 37. The loop below redraws until it finds a subscript not yet flagged, and the
         ' flag is then set, so each subscript is called at most once on a card. mnuNew_Card clears
-        ' the flags, and after 40 draws Draw is disabled, so a free subscript is always left.
+        ' the flags, and a click past the 40th draws nothing, so a free subscript is always left.
         RandomSubscript = Int(Rnd() * MaximumSubscript)
         'Set random subscript to random integer
         While SubGameButton(RandomSubscript).HasBeenDrawn = True

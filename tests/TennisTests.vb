@@ -91,6 +91,23 @@ Public Class TennisTests
     End Sub
 
     <Fact>
+    Sub ChallengeWonAtFortyTakesTheGame()
+        ' The roll goes either way: the challenge at 40 is set up again until it succeeds.
+        InMatch(Sub(match)
+                    Using answers As New Dialogs()
+                        For attempt = 1 To 40
+                            match.btnBackhand.PerformClick()
+                            Score(match, 40, 30, 2, 0, 0, 0)
+                            match.btnQuestioncall.PerformClick()
+                            Assert.Contains(Shown(match), {"40 30 2 0 0 0", "0 0 3 0 0 0"})
+                            If match.lblMygamescore.Text = "0" Then Return
+                        Next
+                        Assert.True(False, "no challenge succeeded")
+                    End Using
+                End Sub)
+    End Sub
+
+    <Fact>
     Sub ThrowingRacquetMayCostFifteenShowingTwentyFiveAsThirtyAndNeverBelowZero()
         InMatch(Sub(match)
                     For Each before In {40, 15, 0}

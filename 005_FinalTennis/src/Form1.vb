@@ -171,6 +171,10 @@ Public Class Form1
         End If
         If gamescore1 = 45 Then
             gamescore1 = 40
+        ElseIf gamescore1 = 55 Then
+            setscore1 = setscore1 + 1
+            gamescore1 = 0
+            gamescore2 = 0
         End If
         ' Static keeps the count between clicks for the life of the form. Restarting the
         ' application clears it.
@@ -195,6 +199,8 @@ Public Class Form1
         ' click turns it back on.
         btnQuestioncall.Enabled = False
         lblMygamescore.Text = gamescore1
+        lblOpponentgamescore.Text = gamescore2
+        lblMysetscore.Text = setscore1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -93,6 +93,29 @@ Public Class RobotArenaTests
     End Sub
 
     <Fact>
+    Sub BossFightWonPaysTheBetAndLostNamesTheBoss()
+        ' The Boss wins most fights on the odds: he is brought back until both outcomes have come.
+        InArena(Sub(parent, arena)
+                    ixsaTia.MoneyUpgrades.setmoney(5000)
+                    Ui.Pump()
+                    Dim outcomes As New HashSet(Of String)
+                    For bout = 1 To 200
+                        Ui.SetField(arena, "boss", True)
+                        Ui.Handler(arena, "EnemyAppear")
+                        Dim before = ixsaTia.MoneyUpgrades.moneyfinder()
+                        Dim said = Fight(arena, "10")
+                        Dim change = If(said(1) = "You Win!", 10, If(said(1) = "Boss Wins", -10, 0))
+                        Assert.Equal(before + change, ixsaTia.MoneyUpgrades.moneyfinder())
+                        Assert.Equal(CStr(before + change), arena.lblMoney.Text)
+                        If change = 10 Then Assert.StartsWith("You beat the Boss!", said(2))
+                        If change <> 0 Then outcomes.Add(said(1))
+                        If outcomes.Count = 2 Then Return
+                    Next
+                    Assert.True(False, "the Boss fights did not both win and lose: " & String.Join(", ", outcomes))
+                End Sub)
+    End Sub
+
+    <Fact>
     Sub BoughtWeaponIsSavedShownAndHandsMoneyBack()
         InArena(Sub(parent, arena)
                     ixsaTia.MoneyUpgrades.setmoney(2000)

@@ -182,7 +182,7 @@ Partial Class Arena
         Me.lblRank.Font = New System.Drawing.Font("Microsoft Sans Serif", 16.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblRank.Location = New System.Drawing.Point(192, 232)
         Me.lblRank.Name = "lblRank"
-        Me.lblRank.Size = New System.Drawing.Size(32, 23)
+        Me.lblRank.Size = New System.Drawing.Size(32, 26)
         Me.lblRank.TabIndex = 15
         Me.lblRank.Text = "E"
         '

@@ -88,6 +88,7 @@ Public Class Arena
                     yourwins = yourwins + 5
                 End If
                 money = money + mybet
+                MoneyUpgrades.setmoney(money)
                 If boss = True Then
                     MessageBox.Show("You beat the Boss!  Keep playing to earn cheats!  You are the best", "YES!")
                     boss = False
@@ -118,7 +119,7 @@ Public Class Arena
         End If
         lblMoney.Text = money
         ' The timer replaces money with MoneyUpgrades.moneyfinder on each tick, so every change
-        ' here is passed on through setmoney.
+        ' here is passed on through setmoney before a message box lets the timer tick.
         MoneyUpgrades.setmoney(money)
         lblEnemyWins.Text = enemywins
         lblYourwins.Text = yourwins
@@ -203,6 +204,7 @@ Public Class Arena
             ' lblYourName as it was.
             picEnemyRobot.Image = Image.FromFile("Boss.jpg")
             lblEnemyName.Text = "Boss"
+            compname = "Boss"
         End If
         If boss = False Then
             Dim picnum As Integer

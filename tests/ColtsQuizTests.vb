@@ -81,6 +81,7 @@ Public Class ColtsQuizTests
         EachQuiz(Sub(quiz, team)
                      Dim entry = Box(quiz, "txtEnterName")
                      Dim name = Names(team)
+                     Ui.Handler(quiz, "btnStart_Click")
                      entry.Text = name(0).Substring(0, name(0).Length - 1)
                      Assert.Equal("0", Box(quiz, "lblScore").Text)
                      Assert.All(Answers(quiz), Sub(t) Assert.Equal("", t.Text))
@@ -95,6 +96,13 @@ Public Class ColtsQuizTests
                      Assert.Equal("2", Box(quiz, "lblScore").Text)
                      entry.Text = "Nobody"
                      Assert.Equal("2", Box(quiz, "lblScore").Text)
+                     ' A player already named, or shown by Give Up, scores no more.
+                     entry.Text = name(0)
+                     Assert.Equal("2", Box(quiz, "lblScore").Text)
+                     Ui.Handler(quiz, "btnGiveUp_Click")
+                     entry.Text = name(0).ToUpper()
+                     Assert.Equal("2", Box(quiz, "lblScore").Text)
+                     Clock(quiz).Enabled = False
                  End Sub)
     End Sub
 
@@ -103,12 +111,13 @@ Public Class ColtsQuizTests
         Ui.Run(Sub()
                    For Each quiz As Form In {New Colts_Championship_Rosters_Quiz.Form2, New Colts_Championship_Rosters_Quiz.Form3}
                        quiz.Show()
+                       Ui.Handler(quiz, "btnStart_Click")
                        Dim score = 0
-                       For Each name In {"big daddy", "Gene Lipscomb", "LIPSCOMB", "Gene ""Big Daddy""Lipscomb"}
+                       For Each name In {"big daddy", "Gene Lipscomb", "LIPSCOMB", "Gene ""Big Daddy"" Lipscomb"}
                            Box(quiz, "txtDT2").Text = ""
                            Box(quiz, "txtEnterName").Text = name
                            score += 1
-                           Assert.Equal("Gene ""Big Daddy""Lipscomb", Box(quiz, "txtDT2").Text)
+                           Assert.Equal("Gene ""Big Daddy"" Lipscomb", Box(quiz, "txtDT2").Text)
                            Assert.Equal(CStr(score), Box(quiz, "lblScore").Text)
                        Next
                    Next

@@ -32,7 +32,7 @@ Public Class Form2
     Const RT As String = "George Preas"
     Const DE1 As String = "Gino Marchetti"
     Const DT1 As String = "Art Donovan"
-    Const DT2 As String = "Gene ""Big Daddy""Lipscomb"
+    Const DT2 As String = "Gene ""Big Daddy"" Lipscomb"
     Const DE2 As String = "Don Joyce"
     Const OLB1 As String = "Bill Pellington"
     Const MLB As String = "Don Shinnick"
@@ -44,7 +44,7 @@ Public Class Form2
 
     ''' <summary>
     ''' Focus goes to the input so the player can type at once. Pressing Start again only re-enables
-    ''' the timer and does not reset seconds.
+    ''' the timer and does not reset seconds; once the time is up it does nothing until a reset.
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
@@ -52,7 +52,7 @@ Public Class Form2
         txtEnterName.Focus()
 
         ''Start timer
-        Timer1.Enabled = True
+        If seconds > 0 Then Timer1.Enabled = True
 
     End Sub
 
@@ -137,6 +137,10 @@ Public Class Form2
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
 
         txtEnterName.Text = Nothing
 
@@ -154,9 +158,12 @@ Public Class Form2
     ''' an accepted surname, ignoring case. A partial name never scores.
     ''' </summary>
     Private Sub txtEnterName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterName.TextChanged
+        ' A name scores only while the clock runs and only into its own empty box, so a name
+        ' typed before Start, again, after Give Up or after the time is up scores nothing.
+        If Timer1.Enabled = False Then Exit Sub
 
         ''Checks if the entered name matches a player
-        If txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper Then
+        If (txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper) And txtQB.Text = Nothing Then
             txtQB.Text = QB
             ' Clearing the input inside correctplayer runs this handler again. The checks below
             ' then read the cleared text, not the name just matched.
@@ -165,84 +172,84 @@ Public Class Form2
             txtQB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Ameche".ToUpper Then
+        If (txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Ameche".ToUpper) And txtFB.Text = Nothing Then
             txtFB.Text = FB
             correctplayer()
             txtFB.BackColor = Color.Blue
             txtFB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Moore".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Moore".ToUpper) And txtHB1.Text = Nothing Then
             txtHB1.Text = HB1
             correctplayer()
             txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = HB2.ToUpper Or txtEnterName.Text.ToUpper = "Dupre".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB2.ToUpper Or txtEnterName.Text.ToUpper = "Dupre".ToUpper) And txtHB2.Text = Nothing Then
             txtHB2.Text = HB2
             correctplayer()
             txtHB2.BackColor = Color.Blue
             txtHB2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Berry".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Berry".ToUpper) And txtWR.Text = Nothing Then
             txtWR.Text = WR
             correctplayer()
             txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mutscheller".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mutscheller".ToUpper) And txtTE.Text = Nothing Then
             txtTE.Text = TE
             correctplayer()
             txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Parker".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Parker".ToUpper) And txtLT.Text = Nothing Then
             txtLT.Text = LT
             correctplayer()
             txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Spinney".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Spinney".ToUpper) And txtLG.Text = Nothing Then
             txtLG.Text = LG
             correctplayer()
             txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Nutter".ToUpper Then
+        If (txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Nutter".ToUpper) And txtC.Text = Nothing Then
             txtC.Text = C
             correctplayer()
             txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sandusky".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sandusky".ToUpper) And txtRG.Text = Nothing Then
             txtRG.Text = RG
             correctplayer()
             txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Preas".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Preas".ToUpper) And txtRT.Text = Nothing Then
             txtRT.Text = RT
             correctplayer()
             txtRT.BackColor = Color.Blue
             txtRT.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Marchetti".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Marchetti".ToUpper) And txtDE1.Text = Nothing Then
             txtDE1.Text = DE1
             correctplayer()
             txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Donovan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Donovan".ToUpper) And txtDT1.Text = Nothing Then
             txtDT1.Text = DT1
             correctplayer()
             txtDT1.BackColor = Color.Blue
@@ -251,64 +258,64 @@ Public Class Form2
 
         ' Four forms are accepted here. The full-name form must match DT2 exactly, including its
         ' embedded quotation marks.
-        If txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Lipscomb".ToUpper _
-            Or txtEnterName.Text.ToUpper = "Big Daddy".ToUpper Or txtEnterName.Text.ToUpper = "Gene Lipscomb".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Lipscomb".ToUpper _
+            Or txtEnterName.Text.ToUpper = "Big Daddy".ToUpper Or txtEnterName.Text.ToUpper = "Gene Lipscomb".ToUpper) And txtDT2.Text = Nothing Then
             txtDT2.Text = DT2
             correctplayer()
             txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Joyce".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Joyce".ToUpper) And txtDE2.Text = Nothing Then
             txtDE2.Text = DE2
             correctplayer()
             txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Pellington".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Pellington".ToUpper) And txtOLB1.Text = Nothing Then
             txtOLB1.Text = OLB1
             correctplayer()
             txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper Then
+        If (txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper) And txtMLB.Text = Nothing Then
             txtMLB.Text = MLB
             correctplayer()
             txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Sanford".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Sanford".ToUpper) And txtOLB2.Text = Nothing Then
             txtOLB2.Text = OLB2
             correctplayer()
             txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Taseff".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Taseff".ToUpper) And txtCB1.Text = Nothing Then
             txtCB1.Text = CB1
             correctplayer()
             txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Nelson".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Nelson".ToUpper) And txtS1.Text = Nothing Then
             txtS1.Text = S1
             correctplayer()
             txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Brown".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Brown".ToUpper) And txtS2.Text = Nothing Then
             txtS2.Text = S2
             correctplayer()
             txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Davis".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Davis".ToUpper) And txtCB2.Text = Nothing Then
             txtCB2.Text = CB2
             correctplayer()
             txtCB2.BackColor = Color.Blue
@@ -462,6 +469,10 @@ Public Class Form2
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
 
     End Sub
 End Class

@@ -30,7 +30,7 @@ Public Class Form3
     Private Const RT As String = "George Preas"
     Private Const DE1 As String = "Gino Marchetti"
     Private Const DT1 As String = "Art Donovan"
-    Private Const DT2 As String = "Gene ""Big Daddy""Lipscomb"
+    Private Const DT2 As String = "Gene ""Big Daddy"" Lipscomb"
     Private Const DE2 As String = "Don Joyce"
     Private Const OLB1 As String = "Bill Pellington"
     Private Const MLB As String = "Dick Szymanski"
@@ -42,11 +42,11 @@ Public Class Form3
 
     ''' <summary>
     ''' Focus moves to the entry box so the player can type at once. Clicking again while the timer
-    ''' runs changes nothing, since it is already enabled.
+    ''' runs changes nothing, since it is already enabled, and after the time is up it starts nothing.
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         txtEnterName.Focus()
-        Timer1.Enabled = True
+        If seconds > 0 Then Timer1.Enabled = True
     End Sub
 
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -119,6 +119,10 @@ Public Class Form3
         txtS1.Text = vbNullString
         txtS2.Text = vbNullString
         txtCB2.Text = vbNullString
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
         txtEnterName.Text = vbNullString
 
     End Sub
@@ -133,91 +137,94 @@ Public Class Form3
     ''' listed surname, ignoring case.
     ''' </summary>
     Private Sub txtEnterName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterName.TextChanged
-        If txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper Then
+        ' A name scores only while the clock runs and only into its own empty box, so a name
+        ' typed before Start, again, after Give Up or after the time is up scores nothing.
+        If Timer1.Enabled = False Then Exit Sub
+        If (txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper) And txtQB.Text = vbNullString Then
             txtQB.Text = QB
             correctplayer()
             txtQB.BackColor = Color.Blue
             txtQB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Ameche".ToUpper Then
+        If (txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Ameche".ToUpper) And txtFB.Text = vbNullString Then
             txtFB.Text = FB
             correctplayer()
             txtFB.BackColor = Color.Blue
             txtFB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Moore".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Moore".ToUpper) And txtHB1.Text = vbNullString Then
             txtHB1.Text = HB1
             correctplayer()
             txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = HB2.ToUpper Or txtEnterName.Text.ToUpper = "Hawkins".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB2.ToUpper Or txtEnterName.Text.ToUpper = "Hawkins".ToUpper) And txtHB2.Text = vbNullString Then
             txtHB2.Text = HB2
             correctplayer()
             txtHB2.BackColor = Color.Blue
             txtHB2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Berry".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Berry".ToUpper) And txtWR.Text = vbNullString Then
             txtWR.Text = WR
             correctplayer()
             txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mutscheller".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mutscheller".ToUpper) And txtTE.Text = vbNullString Then
             txtTE.Text = TE
             correctplayer()
             txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Parker".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Parker".ToUpper) And txtLT.Text = vbNullString Then
             txtLT.Text = LT
             correctplayer()
             txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Spinney".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Spinney".ToUpper) And txtLG.Text = vbNullString Then
             txtLG.Text = LG
             correctplayer()
             txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Nutter".ToUpper Then
+        If (txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Nutter".ToUpper) And txtC.Text = vbNullString Then
             txtC.Text = C
             correctplayer()
             txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sandusky".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sandusky".ToUpper) And txtRG.Text = vbNullString Then
             txtRG.Text = RG
             correctplayer()
             txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Preas".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Preas".ToUpper) And txtRT.Text = vbNullString Then
             txtRT.Text = RT
             correctplayer()
             txtRT.BackColor = Color.Blue
             txtRT.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Marchetti".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Marchetti".ToUpper) And txtDE1.Text = vbNullString Then
             txtDE1.Text = DE1
             correctplayer()
             txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Donovan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Donovan".ToUpper) And txtDT1.Text = vbNullString Then
             txtDT1.Text = DT1
             correctplayer()
             txtDT1.BackColor = Color.Blue
@@ -226,63 +233,63 @@ Public Class Form3
 
         ' The full constant carries the nickname in embedded quotes, so the surname, the nickname
         ' alone and the name without the nickname are also accepted.
-        If txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Lipscomb".ToUpper _
-            Or txtEnterName.Text.ToUpper = "Big Daddy".ToUpper Or txtEnterName.Text.ToUpper = "Gene Lipscomb".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Lipscomb".ToUpper _
+            Or txtEnterName.Text.ToUpper = "Big Daddy".ToUpper Or txtEnterName.Text.ToUpper = "Gene Lipscomb".ToUpper) And txtDT2.Text = vbNullString Then
             txtDT2.Text = DT2
             correctplayer()
             txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Joyce".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Joyce".ToUpper) And txtDE2.Text = vbNullString Then
             txtDE2.Text = DE2
             correctplayer()
             txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Pellington".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Pellington".ToUpper) And txtOLB1.Text = vbNullString Then
             txtOLB1.Text = OLB1
             correctplayer()
             txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Szymanski".ToUpper Then
+        If (txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Szymanski".ToUpper) And txtMLB.Text = vbNullString Then
             txtMLB.Text = MLB
             correctplayer()
             txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper) And txtOLB2.Text = vbNullString Then
             txtOLB2.Text = OLB2
             correctplayer()
             txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Taseff".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Taseff".ToUpper) And txtCB1.Text = vbNullString Then
             txtCB1.Text = CB1
             correctplayer()
             txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Nelson".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Nelson".ToUpper) And txtS1.Text = vbNullString Then
             txtS1.Text = S1
             correctplayer()
             txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Brown".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Brown".ToUpper) And txtS2.Text = vbNullString Then
             txtS2.Text = S2
             correctplayer()
             txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
 
-        If txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Davis".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Davis".ToUpper) And txtCB2.Text = vbNullString Then
             txtCB2.Text = CB2
             correctplayer()
             txtCB2.BackColor = Color.Blue
@@ -396,6 +403,10 @@ Public Class Form3
         txtS1.Text = vbNullString
         txtS2.Text = vbNullString
         txtCB2.Text = vbNullString
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
     End Sub
 
 End Class

@@ -34,11 +34,11 @@ Public Class Form4
 
     ''' <summary>
     ''' Focus goes to the entry box so the player can type at once. Enabling a timer that is already
-    ''' running leaves the countdown where it is.
+    ''' running leaves the countdown where it is; once the time is up the timer stays off.
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         txtEnterName.Focus()
-        Timer1.Enabled = True
+        If seconds > 0 Then Timer1.Enabled = True
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -107,6 +107,10 @@ Public Class Form4
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
         txtEnterName.Text = Nothing
     End Sub
 
@@ -119,9 +123,12 @@ Public Class Form4
     ''' listed surname, ignoring case. Spaces count, so "Orr " with a trailing space does not match.
     ''' </summary>
     Private Sub txtEnterName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterName.TextChanged
+        ' A name scores only while the clock runs and only into its own empty box, so a name
+        ' typed before Start, again, after Give Up or after the time is up scores nothing.
+        If Timer1.Enabled = False Then Exit Sub
         'Quarterback
 
-        If txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Morrall".ToUpper Then
+        If (txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Morrall".ToUpper) And txtQB.Text = Nothing Then
             txtQB.Text = QB
             ' correctplayer empties txtEnterName, which raises this handler again with empty text,
             ' and that nested pass matches nothing. The later branches of the outer pass also see
@@ -131,147 +138,147 @@ Public Class Form4
             txtQB.ForeColor = Color.White
         End If
         'Fullback
-        If txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Hill".ToUpper Then
+        If (txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Hill".ToUpper) And txtFB.Text = Nothing Then
             txtFB.Text = FB
             Call correctplayer()
             txtFB.BackColor = Color.Blue
             txtFB.ForeColor = Color.White
         End If
         'Halfback
-        If txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Matte".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Matte".ToUpper) And txtHB1.Text = Nothing Then
             txtHB1.Text = HB1
             Call correctplayer()
             txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
         'Wide Receiver 1
-        If txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Richardson".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Richardson".ToUpper) And txtWR.Text = Nothing Then
             txtWR.Text = WR
             Call correctplayer()
             txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
         'Wide Receiver 2
-        If txtEnterName.Text.ToUpper = WR2.ToUpper Or txtEnterName.Text.ToUpper = "Orr".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR2.ToUpper Or txtEnterName.Text.ToUpper = "Orr".ToUpper) And txtWR2.Text = Nothing Then
             txtWR2.Text = WR2
             Call correctplayer()
             txtWR2.BackColor = Color.Blue
             txtWR2.ForeColor = Color.White
         End If
         'Tight End
-        If txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mackey".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mackey".ToUpper) And txtTE.Text = Nothing Then
             txtTE.Text = TE
             Call correctplayer()
             txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
         'Left Tackle
-        If txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Vogel".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Vogel".ToUpper) And txtLT.Text = Nothing Then
             txtLT.Text = LT
             Call correctplayer()
             txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
         'Left Guard
-        If txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Ressler".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Ressler".ToUpper) And txtLG.Text = Nothing Then
             txtLG.Text = LG
             Call correctplayer()
             txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
         'Center
-        If txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Curry".ToUpper Then
+        If (txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Curry".ToUpper) And txtC.Text = Nothing Then
             txtC.Text = C
             Call correctplayer()
             txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
         'Right Guard
-        If txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sullivan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Sullivan".ToUpper) And txtRG.Text = Nothing Then
             txtRG.Text = RG
             Call correctplayer()
             txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
         'Right Tackle
-        If txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Ball".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Ball".ToUpper) And txtRT.Text = Nothing Then
             txtRT.Text = RT
             Call correctplayer()
             txtRT.BackColor = Color.Blue
             txtRT.ForeColor = Color.White
         End If
         'Defensive End 1
-        If txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper) And txtDE1.Text = Nothing Then
             txtDE1.Text = DE1
             Call correctplayer()
             txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
         'Defensive Tackle 1
-        If txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper) And txtDT1.Text = Nothing Then
             txtDT1.Text = DT1
             Call correctplayer()
             txtDT1.BackColor = Color.Blue
             txtDT1.ForeColor = Color.White
         End If
         'Defensive Tackle 2
-        If txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Miller".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Miller".ToUpper) And txtDT2.Text = Nothing Then
             txtDT2.Text = DT2
             Call correctplayer()
             txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
         'Defensive End2
-        If txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Braase".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Braase".ToUpper) And txtDE2.Text = Nothing Then
             txtDE2.Text = DE2
             Call correctplayer()
             txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
         'Outside Linebacker 1
-        If txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Curtis".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Curtis".ToUpper) And txtOLB1.Text = Nothing Then
             txtOLB1.Text = OLB1
             Call correctplayer()
             txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
         'Middle Linebacker 
-        If txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Gaubatz".ToUpper Then
+        If (txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Gaubatz".ToUpper) And txtMLB.Text = Nothing Then
             txtMLB.Text = MLB
             Call correctplayer()
             txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
         'Outside Linebacker 2
-        If txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Shinnick".ToUpper) And txtOLB2.Text = Nothing Then
             txtOLB2.Text = OLB2
             Call correctplayer()
             txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
         'Corner Back 1
-        If txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Boyd".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Boyd".ToUpper) And txtCB1.Text = Nothing Then
             txtCB1.Text = CB1
             Call correctplayer()
             txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
         'Safety 1
-        If txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Logan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Logan".ToUpper) And txtS1.Text = Nothing Then
             txtS1.Text = S1
             Call correctplayer()
             txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
         'Safety 2
-        If txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Volk".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Volk".ToUpper) And txtS2.Text = Nothing Then
             txtS2.Text = S2
             Call correctplayer()
             txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
         'Cornerback 2
-        If txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Lyles".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Lyles".ToUpper) And txtCB2.Text = Nothing Then
             txtCB2.Text = CB2
             Call correctplayer()
             txtCB2.BackColor = Color.Blue
@@ -378,5 +385,9 @@ Public Class Form4
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
     End Sub
 End Class

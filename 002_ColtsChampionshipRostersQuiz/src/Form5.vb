@@ -40,7 +40,7 @@ Public Class Form5
         ' Focus goes to the entry box so the player can type at once. The answer boxes are
         ' read-only and have no tab stop.
         txtEnterName.Focus()
-        Timer1.Enabled = True
+        If seconds > 0 Then Timer1.Enabled = True
 
     End Sub
 
@@ -111,6 +111,10 @@ Public Class Form5
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
         txtEnterName.Text = Nothing
     End Sub
 
@@ -124,68 +128,71 @@ Public Class Form5
     ''' below it see empty text and one entry fills at most one position.
     ''' </summary>
     Private Sub txtEnterName_TextChanged(sender As Object, e As EventArgs) Handles txtEnterName.TextChanged
+        ' A name scores only while the clock runs and only into its own empty box, so a name
+        ' typed before Start, again, after Give Up or after the time is up scores nothing.
+        If Timer1.Enabled = False Then Exit Sub
 
-        If txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper Then  '   if true then go
+        If (txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Unitas".ToUpper) And txtQB.Text = Nothing Then  '   if true then go
             txtQB.Text = QB                                                             '   show answer in textbox
             Call correctplayer()                                                        '   call the correctplayer function
             txtQB.BackColor = Color.Blue                                                '   change background color
             txtQB.ForeColor = Color.White                                              '   change font color
         End If
-        If txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Hill".ToUpper Then
+        If (txtEnterName.Text.ToUpper = FB.ToUpper Or txtEnterName.Text.ToUpper = "Hill".ToUpper) And txtFB.Text = Nothing Then
             txtFB.Text = FB
             Call correctplayer()
             txtFB.BackColor = Color.Blue
             txtFB.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Bulaich".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Bulaich".ToUpper) And txtHB1.Text = Nothing Then
             txtHB1.Text = HB1
             Call correctplayer()
             txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Hinton".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Hinton".ToUpper) And txtWR.Text = Nothing Then
             txtWR.Text = WR
             Call correctplayer()
             txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = WR2.ToUpper Or txtEnterName.Text.ToUpper = "Jefferson".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR2.ToUpper Or txtEnterName.Text.ToUpper = "Jefferson".ToUpper) And txtWR2.Text = Nothing Then
             txtWR2.Text = WR2
             Call correctplayer()
             txtWR2.BackColor = Color.Blue
             txtWR2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mackey".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Mackey".ToUpper) And txtTE.Text = Nothing Then
             txtTE.Text = TE
             Call correctplayer()
             txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Vogel".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Vogel".ToUpper) And txtLT.Text = Nothing Then
             txtLT.Text = LT
             Call correctplayer()
             txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Ressler".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Ressler".ToUpper) And txtLG.Text = Nothing Then
             txtLG.Text = LG
             Call correctplayer()
             txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Curry".ToUpper Then
+        If (txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Curry".ToUpper) And txtC.Text = Nothing Then
             txtC.Text = C
             Call correctplayer()
             txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Williams".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Williams".ToUpper) And txtRG.Text = Nothing Then
             txtRG.Text = RG
             Call correctplayer()
             txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Sullivan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Sullivan".ToUpper) And txtRT.Text = Nothing Then
             txtRT.Text = RT
             Call correctplayer()
             txtRT.BackColor = Color.Blue
@@ -195,67 +202,67 @@ Public Class Form5
 
         ' "Smith" is also listed for DT1 below, but a match here empties the entry first, so the
         ' surname alone fills only DE1.
-        If txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper) And txtDE1.Text = Nothing Then
             txtDE1.Text = DE1
             Call correctplayer()
             txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper) And txtDT1.Text = Nothing Then
             txtDT1.Text = DT1
             Call correctplayer()
             txtDT1.BackColor = Color.Blue
             txtDT1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Miller".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Miller".ToUpper) And txtDT2.Text = Nothing Then
             txtDT2.Text = DT2
             Call correctplayer()
             txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Hilton".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Hilton".ToUpper) And txtDE2.Text = Nothing Then
             txtDE2.Text = DE2
             Call correctplayer()
             txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Grant".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Grant".ToUpper) And txtOLB1.Text = Nothing Then
             txtOLB1.Text = OLB1
             Call correctplayer()
             txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Curtis".ToUpper Then
+        If (txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Curtis".ToUpper) And txtMLB.Text = Nothing Then
             txtMLB.Text = MLB
             Call correctplayer()
             txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Hendricks".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "Hendricks".ToUpper) And txtOLB2.Text = Nothing Then
             txtOLB2.Text = OLB2
             Call correctplayer()
             txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Stukes".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Stukes".ToUpper) And txtCB1.Text = Nothing Then
             txtCB1.Text = CB1
             Call correctplayer()
             txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Logan".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Logan".ToUpper) And txtS1.Text = Nothing Then
             txtS1.Text = S1
             Call correctplayer()
             txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Volk".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Volk".ToUpper) And txtS2.Text = Nothing Then
             txtS2.Text = S2
             Call correctplayer()
             txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
-        If txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Maxwell".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "Maxwell".ToUpper) And txtCB2.Text = Nothing Then
             txtCB2.Text = CB2
             Call correctplayer()
             txtCB2.BackColor = Color.Blue
@@ -365,6 +372,10 @@ Public Class Form5
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
     End Sub
 
 End Class

@@ -33,11 +33,11 @@ Public Class Form6
 
     ''' <summary>
     ''' Focus goes to the entry box so the player can type at once. The countdown continues from the
-    ''' current value of seconds and is not reset here.
+    ''' current value of seconds and is not reset here, and does not start again once it is at zero.
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         txtEnterName.Focus()
-        Timer1.Enabled = True
+        If seconds > 0 Then Timer1.Enabled = True
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -107,6 +107,10 @@ Public Class Form6
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
         ' Clearing the entry box raises TextChanged, which matches nothing and rewrites the score
         ' label as 0.
         txtEnterName.Text = Nothing
@@ -123,133 +127,136 @@ Public Class Form6
     ''' handler, the reveal paths and the resets ever change them.
     ''' </summary>
     Private Sub txtEnterName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterName.TextChanged
-        If (txtEnterName.Text.ToUpper = QB.ToUpper) Or txtEnterName.Text.ToUpper = "Manning".ToUpper Then
+        ' A name scores only while the clock runs and only into its own empty box, so a name
+        ' typed before Start, again, after Give Up or after the time is up scores nothing.
+        If Timer1.Enabled = False Then Exit Sub
+        If (txtEnterName.Text.ToUpper = QB.ToUpper Or txtEnterName.Text.ToUpper = "Manning".ToUpper) And txtQB.Text = Nothing Then
             txtQB.Text = QB
             correctplayer()
             txtQB.BackColor = Color.Blue
             txtQB.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = HB1.ToUpper) Or txtEnterName.Text.ToUpper = "Rhodes".ToUpper Then
+        If (txtEnterName.Text.ToUpper = HB1.ToUpper Or txtEnterName.Text.ToUpper = "Rhodes".ToUpper) And txtHB1.Text = Nothing Then
             txtHB1.Text = HB1
             correctplayer()
             txtHB1.BackColor = Color.Blue
             txtHB1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = WR.ToUpper) Or txtEnterName.Text.ToUpper = "Harrison".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR.ToUpper Or txtEnterName.Text.ToUpper = "Harrison".ToUpper) And txtWR.Text = Nothing Then
             txtWR.Text = WR
             correctplayer()
             txtWR.BackColor = Color.Blue
             txtWR.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = WR2.ToUpper) Or txtEnterName.Text.ToUpper = "Wayne".ToUpper Then
+        If (txtEnterName.Text.ToUpper = WR2.ToUpper Or txtEnterName.Text.ToUpper = "Wayne".ToUpper) And txtWR2.Text = Nothing Then
             txtWR2.Text = WR2
             correctplayer()
             txtWR2.BackColor = Color.Blue
             txtWR2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = TE.ToUpper) Or txtEnterName.Text.ToUpper = "Clark".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE.ToUpper Or txtEnterName.Text.ToUpper = "Clark".ToUpper) And txtTE.Text = Nothing Then
             txtTE.Text = TE
             correctplayer()
             txtTE.BackColor = Color.Blue
             txtTE.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = TE2.ToUpper) Or txtEnterName.Text.ToUpper = "Utecht".ToUpper Then
+        If (txtEnterName.Text.ToUpper = TE2.ToUpper Or txtEnterName.Text.ToUpper = "Utecht".ToUpper) And txtTE2.Text = Nothing Then
             txtTE2.Text = TE2
             correctplayer()
             txtTE2.BackColor = Color.Blue
             txtTE2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = LT.ToUpper) Or txtEnterName.Text.ToUpper = "Glenn".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LT.ToUpper Or txtEnterName.Text.ToUpper = "Glenn".ToUpper) And txtLT.Text = Nothing Then
             txtLT.Text = LT
             correctplayer()
             txtLT.BackColor = Color.Blue
             txtLT.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = LG.ToUpper) Or txtEnterName.Text.ToUpper = "Gandy".ToUpper Then
+        If (txtEnterName.Text.ToUpper = LG.ToUpper Or txtEnterName.Text.ToUpper = "Gandy".ToUpper) And txtLG.Text = Nothing Then
             txtLG.Text = LG
             correctplayer()
             txtLG.BackColor = Color.Blue
             txtLG.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = C.ToUpper) Or txtEnterName.Text.ToUpper = "Saturday".ToUpper Then
+        If (txtEnterName.Text.ToUpper = C.ToUpper Or txtEnterName.Text.ToUpper = "Saturday".ToUpper) And txtC.Text = Nothing Then
             txtC.Text = C
             correctplayer()
             txtC.BackColor = Color.Blue
             txtC.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = RG.ToUpper) Or txtEnterName.Text.ToUpper = "Scott".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RG.ToUpper Or txtEnterName.Text.ToUpper = "Scott".ToUpper) And txtRG.Text = Nothing Then
             txtRG.Text = RG
             correctplayer()
             txtRG.BackColor = Color.Blue
             txtRG.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = RT.ToUpper) Or txtEnterName.Text.ToUpper = "Diem".ToUpper Then
+        If (txtEnterName.Text.ToUpper = RT.ToUpper Or txtEnterName.Text.ToUpper = "Diem".ToUpper) And txtRT.Text = Nothing Then
             txtRT.Text = RT
             correctplayer()
             txtRT.BackColor = Color.Blue
             txtRT.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = DE1.ToUpper) Or txtEnterName.Text.ToUpper = "Mathis".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Mathis".ToUpper) And txtDE1.Text = Nothing Then
             txtDE1.Text = DE1
             correctplayer()
             txtDE1.BackColor = Color.Blue
             txtDE1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = DT1.ToUpper) Or txtEnterName.Text.ToUpper = "McFarland".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT1.ToUpper Or txtEnterName.Text.ToUpper = "McFarland".ToUpper) And txtDT1.Text = Nothing Then
             txtDT1.Text = DT1
             correctplayer()
             txtDT1.BackColor = Color.Blue
             txtDT1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = DT2.ToUpper) Or txtEnterName.Text.ToUpper = "Brock".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DT2.ToUpper Or txtEnterName.Text.ToUpper = "Brock".ToUpper) And txtDT2.Text = Nothing Then
             txtDT2.Text = DT2
             correctplayer()
             txtDT2.BackColor = Color.Blue
             txtDT2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = DE2.ToUpper) Or txtEnterName.Text.ToUpper = "Freeney".ToUpper Then
+        If (txtEnterName.Text.ToUpper = DE2.ToUpper Or txtEnterName.Text.ToUpper = "Freeney".ToUpper) And txtDE2.Text = Nothing Then
             txtDE2.Text = DE2
             correctplayer()
             txtDE2.BackColor = Color.Blue
             txtDE2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = OLB1.ToUpper) Or txtEnterName.Text.ToUpper = "Gardner".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB1.ToUpper Or txtEnterName.Text.ToUpper = "Gardner".ToUpper) And txtOLB1.Text = Nothing Then
             txtOLB1.Text = OLB1
             correctplayer()
             txtOLB1.BackColor = Color.Blue
             txtOLB1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = MLB.ToUpper) Or txtEnterName.Text.ToUpper = "Brackett".ToUpper Then
+        If (txtEnterName.Text.ToUpper = MLB.ToUpper Or txtEnterName.Text.ToUpper = "Brackett".ToUpper) And txtMLB.Text = Nothing Then
             txtMLB.Text = MLB
             correctplayer()
             txtMLB.BackColor = Color.Blue
             txtMLB.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = OLB2.ToUpper) Or txtEnterName.Text.ToUpper = "June".ToUpper Then
+        If (txtEnterName.Text.ToUpper = OLB2.ToUpper Or txtEnterName.Text.ToUpper = "June".ToUpper) And txtOLB2.Text = Nothing Then
             txtOLB2.Text = OLB2
             correctplayer()
             txtOLB2.BackColor = Color.Blue
             txtOLB2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = CB1.ToUpper) Or txtEnterName.Text.ToUpper = "Harper".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB1.ToUpper Or txtEnterName.Text.ToUpper = "Harper".ToUpper) And txtCB1.Text = Nothing Then
             txtCB1.Text = CB1
             correctplayer()
             txtCB1.BackColor = Color.Blue
             txtCB1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = S1.ToUpper) Or txtEnterName.Text.ToUpper = "Sanders".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S1.ToUpper Or txtEnterName.Text.ToUpper = "Sanders".ToUpper) And txtS1.Text = Nothing Then
             txtS1.Text = S1
             correctplayer()
             txtS1.BackColor = Color.Blue
             txtS1.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = S2.ToUpper) Or txtEnterName.Text.ToUpper = "Bethea".ToUpper Then
+        If (txtEnterName.Text.ToUpper = S2.ToUpper Or txtEnterName.Text.ToUpper = "Bethea".ToUpper) And txtS2.Text = Nothing Then
             txtS2.Text = S2
             correctplayer()
             txtS2.BackColor = Color.Blue
             txtS2.ForeColor = Color.White
         End If
-        If (txtEnterName.Text.ToUpper = CB2.ToUpper) Or txtEnterName.Text.ToUpper = "David".ToUpper Then
+        If (txtEnterName.Text.ToUpper = CB2.ToUpper Or txtEnterName.Text.ToUpper = "David".ToUpper) And txtCB2.Text = Nothing Then
             txtCB2.Text = CB2
             correctplayer()
             txtCB2.BackColor = Color.Blue
@@ -351,5 +358,9 @@ Public Class Form6
         txtS1.Text = Nothing
         txtS2.Text = Nothing
         txtCB2.Text = Nothing
+        ' Named players' boxes go back to the designer's colours.
+        For Each box As Control In Controls
+            If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
+        Next
     End Sub
 End Class

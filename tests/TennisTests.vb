@@ -63,13 +63,6 @@ Public Class TennisTests
                         shot.PerformClick()
                         Assert.Contains(Shown(match), {"0 0 0 0 1 0", "0 0 0 0 0 1"})
                     Next
-                    Using answers As New Dialogs()
-                        Score(match, 40, 40, 5, 5, 1, 1)
-                        match.btnForehand.PerformClick()
-                        Assert.Contains(Shown(match), {"0 0 0 0 2 1", "0 0 0 0 1 2"})
-                        Assert.Equal(If(match.lblMymatchscore.Text = "2", "You have won. Congratulations.", "You have lost. Hit the practice courts."),
-                                     answers.Texts.Single())
-                    End Using
                 End Sub)
     End Sub
 
@@ -83,8 +76,10 @@ Public Class TennisTests
                             Assert.Contains(match.lblMygamescore.Text, {"30", "40"})
                             Assert.False(match.btnQuestioncall.Enabled)
                             match.btnBackhand.PerformClick()
-                            Assert.True(match.btnQuestioncall.Enabled)
+                            Assert.Equal(challenge < 5, match.btnQuestioncall.Enabled)
                         Next
+                        match.btnForehand.PerformClick()
+                        Assert.False(match.btnQuestioncall.Enabled)
                         Assert.Equal({"Only 4 challenges left.", "Only 3 challenges left.", "Only 2 challenges left.", "Only 1 challenge left."}, answers.Texts)
                     End Using
                 End Sub)
@@ -131,13 +126,19 @@ Public Class TennisTests
     End Sub
 
     <Fact>
-    Sub BackhandWinningMatchCongratulatesAndRestarts()
-        ' The point goes either way: the match point is set up again until you win it.
-        Dim steps As New List(Of String) From {"btnFederer_Click"}
-        For attempt = 1 To 20
-            steps.AddRange({"gamescore1=40", "gamescore2=0", "setscore1=5", "matchscore1=1", "matchscore2=0", "btnBackhand_Click"})
+    Sub MatchPointWonOrLostOnEitherStrokeShowsResultAndRestarts()
+        ' Whoever takes the point at a set all, five games all and 40 all takes the match: the
+        ' program is run again until both outcomes have come on each stroke.
+        For Each stroke In {"btnForehand_Click", "btnBackhand_Click"}
+            Dim outcomes As New HashSet(Of String)
+            For attempt = 1 To 20
+                If outcomes.Count = 2 Then Exit For
+                Dim output = Ui.Ending("FinalTennis.exe", "btnFederer_Click", "gamescore1=40", "gamescore2=40", "setscore1=5", "setscore2=5",
+                                       "matchscore1=1", "matchscore2=1", stroke).Trim()
+                Assert.Matches("^(You have won\. Congratulations\.|You have lost\. Hit the practice courts\.)\s+restarted$", output)
+                outcomes.Add(output)
+            Next
+            Assert.Equal(2, outcomes.Count)
         Next
-        Dim output = Ui.Ending("FinalTennis.exe", steps.ToArray())
-        Assert.EndsWith("You have won. Congratulations." & Environment.NewLine & "restarted", output.Trim())
     End Sub
 End Class

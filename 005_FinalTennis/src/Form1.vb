@@ -6,6 +6,9 @@ Public Class Form1
     Dim matchscore1 As Integer
     Dim matchscore2 As Integer
     Dim result As Integer
+    ' Kept for the life of the form, so the shots know when all five challenges are used.
+    ' Restarting the application clears it.
+    Dim timesplayersquestionsthecall As Integer
     Private Sub btnForehand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForehand.Click
         Dim roll As Integer
         Randomize()
@@ -56,12 +59,14 @@ Public Class Form1
         End If
         If matchscore1 = 2 Then
             MessageBox.Show("You have won. Congratulations.")
+            Application.Restart()
         End If
         If matchscore2 = 2 Then
             MessageBox.Show("You have lost. Hit the practice courts.")
+            Application.Restart()
         End If
-        ' Each shot allows one more question of the call.
-        btnQuestioncall.Enabled = True
+        ' Each shot allows one more question of the call while challenges are left.
+        btnQuestioncall.Enabled = timesplayersquestionsthecall < 5
         lblMygamescore.Text = gamescore1
         lblOpponentgamescore.Text = gamescore2
         lblMysetscore.Text = setscore1
@@ -111,8 +116,9 @@ Public Class Form1
         End If
         If matchscore2 = 2 Then
             MessageBox.Show("You have lost. Hit the practice courts.")
+            Application.Restart()
         End If
-        btnQuestioncall.Enabled = True
+        btnQuestioncall.Enabled = timesplayersquestionsthecall < 5
         lblMygamescore.Text = gamescore1
         lblOpponentgamescore.Text = gamescore2
         lblMysetscore.Text = setscore1
@@ -176,9 +182,6 @@ Public Class Form1
             gamescore1 = 0
             gamescore2 = 0
         End If
-        ' Static keeps the count between clicks for the life of the form. Restarting the
-        ' application clears it.
-        Static timesplayersquestionsthecall = 0
         timesplayersquestionsthecall = timesplayersquestionsthecall + 1
         If timesplayersquestionsthecall = 1 Then
             MessageBox.Show("Only 4 challenges left.")
@@ -196,7 +199,7 @@ Public Class Form1
             btnQuestioncall.Enabled = False
         End If
         ' The button is disabled after every call, whatever the count. A forehand or backhand
-        ' click turns it back on.
+        ' click turns it back on until the fifth challenge is used.
         btnQuestioncall.Enabled = False
         lblMygamescore.Text = gamescore1
         lblOpponentgamescore.Text = gamescore2

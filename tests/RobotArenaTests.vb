@@ -183,6 +183,10 @@ Public Class RobotArenaTests
                     Dim robot = arena.picYourRobot.Image
                     EnterCode(parent, "alternateyou")
                     Assert.NotSame(robot, arena.picYourRobot.Image)
+                    ' The new picture is loaded once, not again on every tick.
+                    robot = arena.picYourRobot.Image
+                    Ui.Pump()
+                    Assert.Same(robot, arena.picYourRobot.Image)
 
                     parent.mnuClearcodes.PerformClick()
                     Assert.False(CBool(ixsaTia.MoneyUpgrades.cheatfinder1()) Or CBool(ixsaTia.MoneyUpgrades.cheatfinder2()) Or

@@ -44,8 +44,8 @@ Public Class Arena
             ' wins.
             enemyodds = enemyodds + 50
         End If
-        ' Asks again until the bet fits both the rank's cap and the current money. Rank only takes
-        ' the values 1..6, and each has its own prompt.
+        ' Asks again until the bet is not negative and fits both the rank's cap and the current
+        ' money. Rank only takes the values 1..6, and each has its own prompt.
         Do
             If rank = 1 Then
                 Do
@@ -75,7 +75,7 @@ Public Class Arena
             If rank = 6 Then
                 mybet = Val(InputBox("Enter bet.  No max bet.", "Bets"))
             End If
-        Loop Until mybet <= money
+        Loop Until mybet <= money And mybet >= 0
         ' With kickbutt set, the odds are ignored and every fight counts as a win.
         If kickbutt = False Then
             If myodds > enemyodds Then
@@ -113,8 +113,8 @@ Public Class Arena
             End If
             money = money + mybet
         End If
-        ' Runs after every outcome, draws and losses included, and adds the bet once more.
-        If doublemoney = True Then
+        ' After a win the bet is added once more, so a won bet pays twice.
+        If doublemoney = True And (kickbutt = True Or myodds > enemyodds) Then
             money = money + mybet
         End If
         lblMoney.Text = money
@@ -199,6 +199,8 @@ Public Class Arena
         End If
     End Function
     Sub EnemyAppear()
+        ' The last enemy's picture is let go before the next one is loaded.
+        If picEnemyRobot.Image IsNot Nothing Then picEnemyRobot.Image.Dispose()
         If boss = True Then
             ' Images load by relative path from the working directory. This branch leaves
             ' lblYourName as it was.
@@ -272,9 +274,9 @@ Public Class Arena
             lblWeaponHeld.Text = "Your current weapon is: the hadoken"
         Else : lblWeaponHeld.Text = "Your current weapon is: nothing"
         End If
-        ' This test sees alternateyou from the previous tick, because the cheats are refreshed
-        ' below it.
-        If alternateyou = True Then
+        ' alternateyou still holds the previous tick's value here, because the cheats are refreshed
+        ' below, so the picture is loaded once, on the tick that finds the code newly entered.
+        If alternateyou = False And MoneyUpgrades.cheatfinder3 = True Then
             picYourRobot.Image = Image.FromFile("AlternateYouRobot.jpg")
         End If
         kickbutt = MoneyUpgrades.cheatfinder1

@@ -103,8 +103,39 @@ Public Class TankFightTests
                              main.mnuLoad.PerformClick()
                          End Using
                          Assert.Equal("Cy 3 Di 5", Shown(main))
+                         ' Cancelled, Save leaves the last file as it is and Load reads nothing.
+                         IO.File.WriteAllLines(saved, {"Ed", "Flo", "7", "9"})
+                         Using answers As New Dialogs(New String() {Nothing, Nothing})
+                             main.mnuSave.PerformClick()
+                             main.mnuLoad.PerformClick()
+                         End Using
+                         Assert.Equal({"Ed", "Flo", "7", "9"}, IO.File.ReadAllLines(saved))
+                         Assert.Equal("Cy 3 Di 5", Shown(main))
                      End Sub)
         IO.Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Sub ShotsFiredTogetherScoreOnceAndTheFieldIsClosed()
+        ' Both tanks start lined up, so both shots would reach the other tank.
+        OnMainScreen(Sub(main, said)
+                         main.btnFight.PerformClick()
+                         Dim field = DirectCast(Ui.Visible(GetType(TankFight.FightForm)), TankFight.FightForm)
+                         Using answers As New Dialogs()
+                             field.Shoot(1)
+                             field.Shoot(2)
+                             Dim until = DateTime.Now.AddSeconds(5)
+                             While Not field.IsDisposed AndAlso DateTime.Now < until
+                                 Ui.Pump(50)
+                             End While
+                             Ui.Pump(500)
+                             Assert.True(field.IsDisposed)
+                             Assert.Single(answers.Texts)
+                         End Using
+                         Dim screens = Ui.Forms().OfType(Of TankFight.TankFight).Where(Function(f) f.Visible).ToList()
+                         Assert.Single(screens)
+                         Assert.Contains(Shown(screens(0)), {"Ann 1 Bob 0", "Ann 0 Bob 1"})
+                     End Sub)
     End Sub
 
     <Fact>

@@ -89,11 +89,11 @@ Public Class FightForm
 
         Passer.SetScore1(CInt(score1))
         Passer.SetScore2(CInt(score2))
-        ' Hide does not raise Closed, so a hit returns to the main screen without the running-away
-        ' message.
+        ' Dispose does not raise Closed, so a hit returns to the main screen without the
+        ' running-away message, and the field's timers go with it.
         Dim main As New TankFight
         main.Show()
-        Me.Hide()
+        Me.Dispose()
     End Sub
 
 #End Region
@@ -114,8 +114,10 @@ Public Class FightForm
             tmrMoveShot1.Enabled = False
             shot1 = Point.Empty
         ElseIf shot1.Y <= picTank2.Bottom And shot1.X >= picTank2.Left And shot1.X <= picTank2.Right Then
-            ' The fight is over: nothing moves or fires while the hit is shown.
+            ' The fight is over: nothing moves or fires while the hit is shown, and the other
+            ' shot in flight can no longer hit.
             tmrMoveShot1.Enabled = False
+            tmrMoveShot2.Enabled = False
             tmrMove.Enabled = False
             shot1 = Point.Empty
             Hit(1)
@@ -139,6 +141,7 @@ Public Class FightForm
             shot2 = Point.Empty
         ElseIf shot2.Y >= picTank1.Top And shot2.X >= picTank1.Left And shot2.X <= picTank1.Right Then
             tmrMoveShot2.Enabled = False
+            tmrMoveShot1.Enabled = False
             tmrMove.Enabled = False
             shot2 = Point.Empty
             Hit(2)

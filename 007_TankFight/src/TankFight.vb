@@ -96,7 +96,8 @@ Public Class TankFight
     End Sub
 
     Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
-        Save.ShowDialog()
+        ' A cancelled dialog saves nothing, though FileName still holds the last file chosen.
+        If Save.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim NewFile As String = Save.FileName
         ' In VB an empty string equals Nothing, so a blank file name stops the save.
         If NewFile = Nothing Then Exit Sub
@@ -114,7 +115,7 @@ Public Class TankFight
     End Sub
 
     Private Sub mnuLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLoad.Click
-        Open.ShowDialog()
+        If Open.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim NewFile As String = Open.FileName()
         If NewFile = Nothing Then
         Else

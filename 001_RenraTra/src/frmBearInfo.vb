@@ -22,7 +22,7 @@ Public Class frmBearInfo
         frmBearInfo.Show()
 
         ' Hide keeps this form in memory, so the hidden window stays alive after the next screen
-        ' opens.
+        ' opens, and Restart shows it again.
         Me.Hide()
 
     End Sub

@@ -20,8 +20,8 @@ Partial Public Class frmBearInfo2
         ' on every click.
         Dim frmBearInfo3 As New frmBearInfo3
         frmBearInfo3.Show()
-        ' Hide keeps this form alive and hidden; nothing here shows it again.
-        Me.Hide()
+        ' Nothing shows this form again, so it is closed.
+        Me.Close()
     End Sub
 
     Private Sub picMediumBear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMediumBear.Click
@@ -31,7 +31,7 @@ Partial Public Class frmBearInfo2
         SetSize("Medium")
         Dim frmBearInfo3 As New frmBearInfo3
         frmBearInfo3.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub picLargeBear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picLargeBear.Click
@@ -41,7 +41,7 @@ Partial Public Class frmBearInfo2
         SetSize("Large")
         Dim frmBearInfo3 As New frmBearInfo3
         frmBearInfo3.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub lblSmall_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblSmall.MouseHover
@@ -84,8 +84,8 @@ Partial Public Class frmBearInfo2
     End Sub
 
     ''' <summary>
-    ''' The form's ControlBox is False and the size screens hide rather than close, so this menu
-    ''' item is the only exit offered here; End stops the whole program at once.
+    ''' The form's ControlBox is False, so this menu item is the only exit offered here; End stops
+    ''' the whole program at once.
     ''' </summary>
     Private Sub mnuExit2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit2.Click
 

@@ -77,7 +77,7 @@ Partial Class frmBearInfo3
         Me.lblOldBear.Name = "lblOldBear"
         Me.lblOldBear.Size = New System.Drawing.Size(152, 24)
         Me.lblOldBear.TabIndex = 3
-        Me.lblOldBear.Text = "16 and older"
+        Me.lblOldBear.Text = "17 and older"
         Me.lblOldBear.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblNewChange

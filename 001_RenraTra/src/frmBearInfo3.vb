@@ -13,28 +13,28 @@ Public Class frmBearInfo3
     Dim strBearAge As String
 
     ''' <summary>
-    ''' Each age label passes its choice to SetAge before opening the next screen, then hides this
-    ''' form rather than closing it.
+    ''' Each age label passes its choice to SetAge before opening the next screen, then closes this
+    ''' form.
     ''' </summary>
     Private Sub lblNewBear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNewBear.Click
         SetAge("New")
         Dim frmBearInfo4 As New frmBearInfo4
         frmBearInfo4.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub lblMiddleAged_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblMiddleAged.Click
         SetAge("Middle Aged")
         Dim frmBearInfo4 As New frmBearInfo4
         frmBearInfo4.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub lblOldBear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOldBear.Click
         SetAge("Old")
         Dim frmBearInfo4 As New frmBearInfo4
         frmBearInfo4.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     ''' <summary>

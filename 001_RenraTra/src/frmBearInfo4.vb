@@ -70,13 +70,10 @@ Public Class frmBearInfo4
     End Sub
 
     Private Sub btnRestart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestart.Click
-        Dim frmBearInfoObj As New frmBearInfo
-
-        'show the first form again and hide the current form
-        frmBearInfoObj.Show()
-        ' Hiding keeps this form alive, and Module1 still holds the previous bear until new values
-        ' are set.
-        Hide()
+        'show the first form again and close the current form
+        frmBearInfo.Show()
+        ' Module1 still holds the previous bear until new values are set.
+        Close()
 
     End Sub
 

@@ -87,7 +87,10 @@ Public Class frmFinal
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
         ' Every tick reloads all twelve images, which also replaces any explosion picture from
-        ' the last hit.
+        ' the last hit. The pictures they replace are let go first.
+        For Each can As PictureBox In New PictureBox() {pic1, pic2, pic3, pic4, pic5, pic6, pic7, pic8, pic9, pic10, pic11, pic12}
+            If can.Image IsNot Nothing Then can.Image.Dispose()
+        Next
         Me.pic1.Image = Image.FromFile("popcan2.bmp")
         Me.pic2.Image = Image.FromFile("popcan1.bmp")
         Me.pic3.Image = Image.FromFile("diet.bmp")
@@ -257,6 +260,7 @@ Public Class frmFinal
             ' Static keeps the frame position between ticks and across toggles. Mod 6 wraps
             ' after the last name, so 5 becomes 0.
             Static intCurrent As Integer = 0
+            If picBlood.Image IsNot Nothing Then picBlood.Image.Dispose()
             picBlood.Image = Image.FromFile(astrImages(intCurrent))
             intCurrent = (intCurrent + 1) Mod 6
 

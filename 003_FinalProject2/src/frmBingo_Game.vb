@@ -215,8 +215,10 @@ Public Class frmBingo_Game
 
         ' The file name is relative, so it is looked up in the current working directory.
         ' Image.FromFile throws FileNotFoundException if the file is missing, and the file stays
-        ' locked while the image is in use.
+        ' locked while the image is in use, so the last dog is disposed once the new one shows.
+        Dim OldDog As System.Drawing.Image = btnDog.Image
         btnDog.Image = System.Drawing.Image.FromFile("Dog" & CStr(DogNumber) & ".gif")
+        If OldDog IsNot Nothing Then OldDog.Dispose()
 
     End Sub
 

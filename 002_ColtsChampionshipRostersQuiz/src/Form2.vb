@@ -432,7 +432,7 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Same reset as the Menu item, but the form stays visible and the input box is not cleared.
+    ''' Same reset as the Menu item, but the form stays visible.
     ''' </summary>
     Private Sub StartOverToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartOverToolStripMenuItem.Click
 
@@ -473,6 +473,7 @@ Public Class Form2
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
+        txtEnterName.Text = Nothing
 
     End Sub
 End Class

@@ -407,6 +407,7 @@ Public Class Form3
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
+        txtEnterName.Text = vbNullString
     End Sub
 
 End Class

@@ -74,8 +74,8 @@ Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' Shows Form1 and hides this form, then resets the same state as Start Over and also empties
-    ''' the entry box. Returning later therefore begins a fresh round with the timer stopped.
+    ''' Shows Form1 and hides this form, then resets the same state as Start Over, the entry box
+    ''' included. Returning later therefore begins a fresh round with the timer stopped.
     ''' </summary>
     Private Sub MenuToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuToolStripMenuItem1.Click
         Form1.Show()
@@ -389,5 +389,6 @@ Public Class Form4
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
+        txtEnterName.Text = Nothing
     End Sub
 End Class

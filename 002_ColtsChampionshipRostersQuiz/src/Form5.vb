@@ -201,7 +201,7 @@ Public Class Form5
 
 
         ' "Smith" is also listed for DT1 below, but a match here empties the entry first, so the
-        ' surname alone fills only DE1.
+        ' surname alone fills DE1, and DT1 once DE1 is filled.
         If (txtEnterName.Text.ToUpper = DE1.ToUpper Or txtEnterName.Text.ToUpper = "Smith".ToUpper) And txtDE1.Text = Nothing Then
             txtDE1.Text = DE1
             Call correctplayer()
@@ -376,6 +376,7 @@ Public Class Form5
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
+        txtEnterName.Text = Nothing
     End Sub
 
 End Class

@@ -111,8 +111,7 @@ Public Class Form6
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
-        ' Clearing the entry box raises TextChanged, which matches nothing and rewrites the score
-        ' label as 0.
+        ' Clearing the entry box raises TextChanged, which returns at once as the clock is stopped.
         txtEnterName.Text = Nothing
     End Sub
 
@@ -362,5 +361,6 @@ Public Class Form6
         For Each box As Control In Controls
             If TypeOf box Is TextBox Then box.ResetBackColor() : box.ForeColor = Color.Black
         Next
+        txtEnterName.Text = Nothing
     End Sub
 End Class

@@ -55,6 +55,11 @@ Public Class FightForm
 
     Private Sub Hit(ByVal who As Integer)
         Dim pwn As Integer
+        ' The fight is over: nothing moves or fires while the hit is shown, and the other shot in
+        ' flight can no longer hit.
+        tmrMoveShot1.Enabled = False
+        tmrMoveShot2.Enabled = False
+        tmrMove.Enabled = False
         Randomize()
         ' Rnd is below 1, so this gives 1 to 4; for example 0.99 gives Int(4.96) = 4.
         pwn = Int(4 * Rnd() + 1)
@@ -114,11 +119,6 @@ Public Class FightForm
             tmrMoveShot1.Enabled = False
             shot1 = Point.Empty
         ElseIf shot1.Y <= picTank2.Bottom And shot1.X >= picTank2.Left And shot1.X <= picTank2.Right Then
-            ' The fight is over: nothing moves or fires while the hit is shown, and the other
-            ' shot in flight can no longer hit.
-            tmrMoveShot1.Enabled = False
-            tmrMoveShot2.Enabled = False
-            tmrMove.Enabled = False
             shot1 = Point.Empty
             Hit(1)
         Else
@@ -140,9 +140,6 @@ Public Class FightForm
             tmrMoveShot2.Enabled = False
             shot2 = Point.Empty
         ElseIf shot2.Y >= picTank1.Top And shot2.X >= picTank1.Left And shot2.X <= picTank1.Right Then
-            tmrMoveShot2.Enabled = False
-            tmrMoveShot1.Enabled = False
-            tmrMove.Enabled = False
             shot2 = Point.Empty
             Hit(2)
         Else

@@ -107,7 +107,7 @@ Public Class RenraTraTests
 
     <Fact>
     Sub ExitEndsProgramFromEveryScreen()
-        Ui.Ending("RenraTra.exe", "mnuExit_Click")
+        Ui.Ending("RenraTra.exe", "mnuExit1_Click")
         Ui.Ending("RenraTra.exe", "picBlackBear_Click", "mnuExit2_Click")
         Ui.Ending("RenraTra.exe", "picBlackBear_Click", "picSmallBear_Click", "mnuExit3_Click")
         Ui.Ending("RenraTra.exe", "picBlackBear_Click", "picSmallBear_Click", "lblNewBear_Click", "mnuExit4_Click")

@@ -18,8 +18,8 @@ Public Class frmBearInfo
         SetColor("Black")
 
         'Load the next screen.
-        Dim frmBearInfo As New frmBearInfo2
-        frmBearInfo.Show()
+        Dim frmBearInfo2 As New frmBearInfo2
+        frmBearInfo2.Show()
 
         ' Hide keeps this form in memory, so the hidden window stays alive after the next screen
         ' opens, and Restart shows it again.
@@ -33,8 +33,8 @@ Public Class frmBearInfo
         SetColor("Brown")
 
         'Load the next screen.
-        Dim frmBearInfo As New frmBearInfo2
-        frmBearInfo.Show()
+        Dim frmBearInfo2 As New frmBearInfo2
+        frmBearInfo2.Show()
         Me.Hide()
 
     End Sub
@@ -44,8 +44,8 @@ Public Class frmBearInfo
         SetColor("White")
 
         'Load the next screen.
-        Dim frmBearInfo As New frmBearInfo2
-        frmBearInfo.Show()
+        Dim frmBearInfo2 As New frmBearInfo2
+        frmBearInfo2.Show()
         Me.Hide()
     End Sub
     Private Sub lblBlack_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblBlack.MouseHover
@@ -90,7 +90,7 @@ Public Class frmBearInfo
     ''' ControlBox is False, so this menu item is the only way to leave this window. End stops the
     ''' program at once and does not raise the forms' closing events.
     ''' </summary>
-    Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit1.Click
+    Private Sub mnuExit1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit1.Click
         'This will close the program.
 
         End

@@ -323,7 +323,7 @@ Public Class Form2
         End If
 
         ''Display score on form
-        lblScore.Text = CType(score, String)
+        lblScore.Text = score
 
     End Sub
 

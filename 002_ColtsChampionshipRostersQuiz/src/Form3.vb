@@ -49,7 +49,7 @@ Public Class Form3
         If seconds > 0 Then Timer1.Enabled = True
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

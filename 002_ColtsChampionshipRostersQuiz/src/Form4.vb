@@ -41,7 +41,7 @@ Public Class Form4
         If seconds > 0 Then Timer1.Enabled = True
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     ''' <summary>
@@ -303,8 +303,8 @@ Public Class Form4
         seconds -= 1
         ' Integer division gives whole minutes. For example, 299 seconds gives 4, and the
         ' remainder below gives 59, shown as "4:59".
-        Dim minutesLeft As Integer = Math.Round(seconds) \ 60
-        Dim secondsLeft As Integer = Math.Round(seconds Mod 60)
+        Dim minutesLeft As Integer = seconds \ 60
+        Dim secondsLeft As Integer = seconds Mod 60
         lblTimer.Text = minutesLeft & ":" & secondsLeft
         ' Pads single-digit seconds, so 65 seconds shows "1:05" rather than "1:5".
         If secondsLeft < 10 Then

@@ -44,7 +44,7 @@ Public Class Form5
 
     End Sub
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
     End Sub

@@ -73,13 +73,13 @@ Public Class frmBingo_Game
         GetFiveDifferentRandomIntegers(1, 15, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
 
         'Generate B set random numbers
-        btnB1.Text = CInt(RandomOne)
+        btnB1.Text = RandomOne
         ' Assigning the Integer converts it to plain digits, such as "7" rather than "07", which
         ' is the same form btnDraw_Click uses for calls.
-        btnB2.Text = CInt(RandomTwo)
-        btnB3.Text = CInt(RandomThree)
-        btnB4.Text = CInt(RandomFour)
-        btnB5.Text = CInt(RandomFive)
+        btnB2.Text = RandomTwo
+        btnB3.Text = RandomThree
+        btnB4.Text = RandomFour
+        btnB5.Text = RandomFive
         'Clear B set images
         btnB1.Image = Nothing
         ' Clearing the images removes markers left from the previous card.
@@ -92,11 +92,11 @@ Public Class frmBingo_Game
         GetFiveDifferentRandomIntegers(16, 30, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
 
         'Generate I set random numbers
-        btnI1.Text = CInt(RandomOne)
-        btnI2.Text = CInt(RandomTwo)
-        btnI3.Text = CInt(RandomThree)
-        btnI4.Text = CInt(RandomFour)
-        btnI5.Text = CInt(RandomFive)
+        btnI1.Text = RandomOne
+        btnI2.Text = RandomTwo
+        btnI3.Text = RandomThree
+        btnI4.Text = RandomFour
+        btnI5.Text = RandomFive
         'Clear I set images
         btnI1.Image = Nothing
         btnI2.Image = Nothing
@@ -108,13 +108,13 @@ Public Class frmBingo_Game
         GetFiveDifferentRandomIntegers(31, 45, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
 
         'Generate N set random numbers
-        btnN1.Text = CInt(RandomOne)
+        btnN1.Text = RandomOne
         ' The N column has four tiles, and the center position at 152,192 is held by Button1,
         ' which shows the dog images. RandomThree is drawn by the shared routine but has no tile
         ' here.
-        btnN2.Text = CInt(RandomTwo)
-        btnN4.Text = CInt(RandomFour)
-        btnN5.Text = CInt(RandomFive)
+        btnN2.Text = RandomTwo
+        btnN4.Text = RandomFour
+        btnN5.Text = RandomFive
         'Clear N set images
         btnN1.Image = Nothing
         btnN2.Image = Nothing
@@ -125,11 +125,11 @@ Public Class frmBingo_Game
         GetFiveDifferentRandomIntegers(46, 60, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
 
         'Generate G set random numbers
-        btnG1.Text = CInt(RandomOne)
-        btnG2.Text = CInt(RandomTwo)
-        btnG3.Text = CInt(RandomThree)
-        btnG4.Text = CInt(RandomFour)
-        btnG5.Text = CInt(RandomFive)
+        btnG1.Text = RandomOne
+        btnG2.Text = RandomTwo
+        btnG3.Text = RandomThree
+        btnG4.Text = RandomFour
+        btnG5.Text = RandomFive
         'Clear G set images
         btnG1.Image = Nothing
         btnG2.Image = Nothing
@@ -141,11 +141,11 @@ Public Class frmBingo_Game
         GetFiveDifferentRandomIntegers(61, 75, RandomOne, RandomTwo, RandomThree, RandomFour, RandomFive)
 
         'Generate O set random numbers
-        btnO1.Text = CInt(RandomOne)
-        btnO2.Text = CInt(RandomTwo)
-        btnO3.Text = CInt(RandomThree)
-        btnO4.Text = CInt(RandomFour)
-        btnO5.Text = CInt(RandomFive)
+        btnO1.Text = RandomOne
+        btnO2.Text = RandomTwo
+        btnO3.Text = RandomThree
+        btnO4.Text = RandomFour
+        btnO5.Text = RandomFive
         'Clear O set images
         btnO1.Image = Nothing
         btnO2.Image = Nothing

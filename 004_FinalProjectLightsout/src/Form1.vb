@@ -129,7 +129,6 @@ Public Class Form1
     ''' </summary>
     Private Sub anyButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click, btn2.Click, btn3.Click, btn4.Click, btn5.Click, btn6.Click, btn7.Click, btn8.Click, btn9.Click, btn10.Click, btn11.Click, btn12.Click, btn13.Click, btn14.Click, btn15.Click, btn16.Click, btn17.Click, btn18.Click, btn19.Click, btn20.Click, btn21.Click, btn22.Click, btn23.Click, btn24.Click, btn25.Click, btn26.Click, btn27.Click, btn28.Click, btn29.Click, btn30.Click, btn31.Click, btn32.Click, btn33.Click, btn34.Click, btn35.Click, btn36.Click, btn37.Click, btn38.Click, btn39.Click, btn40.Click, btn41.Click, btn42.Click, btn43.Click, btn44.Click, btn45.Click, btn46.Click, btn47.Click, btn48.Click, btn49.Click, btn50.Click, btn51.Click, btn52.Click, btn53.Click, btn54.Click, btn55.Click, btn56.Click, btn57.Click, btn58.Click, btn59.Click, btn60.Click, btn61.Click, btn62.Click, btn63.Click, btn64.Click, btn65.Click, btn66.Click, btn67.Click, btn68.Click, btn69.Click, btn70.Click, btn71.Click, btn72.Click, btn73.Click, btn74.Click, btn75.Click, btn76.Click, btn77.Click, btn78.Click, btn79.Click, btn80.Click, btn81.Click, btn82.Click, btn83.Click, btn84.Click, btn85.Click, btn86.Click, btn87.Click, btn88.Click, btn89.Click, btn90.Click, btn91.Click, btn92.Click, btn93.Click, btn94.Click, btn95.Click, btn96.Click, btn97.Click, btn98.Click, btn99.Click, btn100.Click
 
-        Dim storeTag As Object
         Dim currentTag As Integer
 
         ' Index i must hold btn(i + 1), in the same order as the Tags and the rows of ten, or a
@@ -239,17 +238,16 @@ Public Class Form1
 
 
         Dim winChecks As Boolean = False
-        Dim nice As Integer
+        Dim square As Integer
         Dim currentButton As Button
         ' Every event in the Handles list comes from a Button, so the cast holds for those clicks.
         currentButton = CType(sender, Button)
-        storeTag = currentButton.Tag
 
 
         ' The neighbour math needs each Tag to hold the button's own number, 1 to 100, matching
         ' its place in myList. A Tag that Val reads as 0 goes to Case Else with index -1, and the
         ' first lookup throws.
-        currentTag = Val(storeTag)
+        currentTag = Val(currentButton.Tag)
 
 
         ' Cases use the zero-based grid index k = Tag - 1, so the row is k \ 10 and the column is
@@ -484,8 +482,8 @@ Public Class Form1
         ' This check runs after the flips, so it sees the new board. winChecks ends True only when
         ' all 100 squares are black. The first white square sets it False and stops the loop, so a
         ' board with only btn100 white still ends False.
-        For nice = 0 To 99
-            If myList(nice).BackColor = Color.White Then
+        For square = 0 To 99
+            If myList(square).BackColor = Color.White Then
 
                 winChecks = False
                 Exit For
@@ -493,7 +491,7 @@ Public Class Form1
                 winChecks = True
             End If
 
-        Next nice
+        Next square
 
 
         ' This shows after every click that leaves the whole board black.

@@ -1,4 +1,4 @@
-Imports System.io
+Imports System.IO
 ''' <summary>
 ''' Fight window. Bets ride on random odds, wins and rank are tracked, and a timer copies money,
 ''' upgrades and cheats in from MoneyUpgrades and upgrades.txt.
@@ -173,10 +173,10 @@ Public Class Arena
     End Sub
     Private Sub btnUpgrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpgrades.Click
         MoneyUpgrades.setmoney(money)
-        Dim f2 As New Upgrades
+        Dim upgradesForm As New Upgrades
         ' The shop opens as a sibling child of the same MDI parent.
-        f2.MdiParent = Me.MdiParent
-        f2.Show()
+        upgradesForm.MdiParent = Me.MdiParent
+        upgradesForm.Show()
     End Sub
     ''' <summary>
     ''' Only the first set flag counts, checked from upgrade1 up. With upgrade1 and upgrade6 both

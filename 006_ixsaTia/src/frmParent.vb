@@ -1,4 +1,4 @@
-Imports system.io
+Imports System.IO
 Public Class frmParent
     Inherits System.Windows.Forms.Form
     Dim code, compname, yourname As String

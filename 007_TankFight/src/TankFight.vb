@@ -23,9 +23,9 @@ Public Class TankFight
         ' Load runs on the first start and each time this form is shown again. The first-time
         ' branch asks for names and colors, while the other branch restores names and scores from
         ' Passer.
-        Dim b As Boolean = Passer.GetFirstTime()
+        Dim firstTime As Boolean = Passer.GetFirstTime()
 
-        If b Then
+        If firstTime Then
             player1 = InputBox("Enter Player One's name", "Name Enter", "Stupid")
             ColorChooser.ShowDialog()
             ' If the dialog is cancelled, ColorChooser.Color keeps its previous value, so the pen
@@ -43,7 +43,7 @@ Public Class TankFight
             lblScore2.Text = CStr(score2)
             ' Set last, so that both names and colors are already stored in Passer.
             Passer.SetFirstTime()
-        ElseIf Not b Then
+        ElseIf Not firstTime Then
             score1 = Passer.GetScore1()
             score2 = Passer.GetScore2()
             lblScore1.Text = CStr(score1)
@@ -57,7 +57,7 @@ Public Class TankFight
 
     Private Sub btnFight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFight.Click
         btnFight.Visible = False
-        Dim NameForm As New FightForm()
+        Dim fightField As New FightForm()
         ' Store names and scores in Passer before opening the fight window, because the next Load
         ' reads them back from there.
         Passer.SetScore1(score1)
@@ -65,7 +65,7 @@ Public Class TankFight
         Passer.SetPlayer1(player1)
         Passer.SetPlayer2(player2)
 
-        NameForm.Show()
+        fightField.Show()
         Me.Hide()
     End Sub
 

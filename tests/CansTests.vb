@@ -10,7 +10,7 @@ Public Class CansTests
 
     ''' <summary>Lets one can pop up, as a tick of the running game does, and returns it.</summary>
     Private Shared Function Tick(ByVal game As ObveVan.frmFinal) As PictureBox
-        Ui.Handler(game, "Timer1_Tick")
+        Ui.Handler(game, "tmrTimer_Tick")
         Return Cans(game).Single(Function(c) c.Visible)
     End Function
 
@@ -165,6 +165,6 @@ Public Class CansTests
                        Assert.StartsWith("This is a simple shooting game.", answers.Texts.Single())
                    End Using
                End Sub)
-        Ui.Ending("ObveVan.exe", "MenuItem3_Click")
+        Ui.Ending("ObveVan.exe", "mnuExit_Click")
     End Sub
 End Class

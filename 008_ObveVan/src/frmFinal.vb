@@ -16,15 +16,15 @@ Public Class frmFinal
 
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         End
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInstruction.Click
+    Private Sub mnuInstruction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInstruction.Click
         MessageBox.Show("This is a simple shooting game.  Place your cursor over a can and click to destroy it! There are also some small things to find, so use the pause button and look around.")
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBlue.Click
+    Private Sub mnuBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBlue.Click
         ' Each colour choice sets btnCheat ForeColor to the form's BackColor so the button
         ' text blends into the background.
         Me.BackColor = Color.Blue
@@ -33,34 +33,34 @@ Public Class frmFinal
         Me.btnCheat.ForeColor = Color.Blue
     End Sub
 
-    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRed.Click
+    Private Sub mnuRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRed.Click
         Me.BackColor = Color.Red
         Me.lblShoot.ForeColor = Color.Gold
         Me.picBlood.ForeColor = Color.Red
         Me.btnCheat.ForeColor = Color.Red
     End Sub
 
-    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuYellow.Click
+    Private Sub mnuYellow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuYellow.Click
         Me.BackColor = Color.Yellow
         Me.lblShoot.ForeColor = Color.Blue
         Me.picBlood.ForeColor = Color.Yellow
         Me.btnCheat.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGreen.Click
+    Private Sub mnuGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGreen.Click
         Me.BackColor = Color.Green
         Me.lblShoot.ForeColor = Color.Gold
         Me.picBlood.ForeColor = Color.Green
         Me.btnCheat.ForeColor = Color.Green
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMagnums.Click
+    Private Sub btnMagnums_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMagnums.Click
         ' FromFile resolves a relative name against the current directory, so the image files
         ' must sit there or a FileNotFoundException is thrown.
         Me.picWeapon.Image = Image.FromFile("Pistols.bmp")
     End Sub
 
-    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReset.Click
+    Private Sub mnuReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReset.Click
         Me.BackColor = Color.Black
         Me.lblShoot.ForeColor = Color.Gold
         Me.picBlood.ForeColor = Color.Black
@@ -85,7 +85,7 @@ Public Class frmFinal
         Me.picWeapon.Image = Image.FromFile("MP5s.bmp")
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
+    Private Sub tmrTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
         ' Every tick reloads all twelve images, which also replaces any explosion picture from
         ' the last hit. The pictures they replace are let go first.
         For Each can As PictureBox In New PictureBox() {pic1, pic2, pic3, pic4, pic5, pic6, pic7, pic8, pic9, pic10, pic11, pic12}
@@ -152,7 +152,7 @@ Public Class frmFinal
         Loop Until intItem <= 12 And intItem >= 1 'This makes it repeat until it happens within the range this provides
     End Sub
 
-    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBlood.Click
+    Private Sub mnuBlood_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBlood.Click
         Me.btnCheat.ForeColor = Color.Transparent
         Me.btnCheat.BackColor = Color.Transparent
         intBlood = intBlood + 1
@@ -293,7 +293,7 @@ Public Class frmFinal
         Me.tmrTimer.Interval = 1200
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheat.Click
+    Private Sub btnCheat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheat.Click
         MessageBox.Show("Congratulations, you found the cheat button!", "Yay!", MessageBoxButtons.OK)
         Me.picShelf.Image = Image.FromFile("Cheat.bmp")
         ' The counter jumps to 700 and all twelve cans show, but the next tick hides all but

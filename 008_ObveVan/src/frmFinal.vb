@@ -204,19 +204,19 @@ Public Class frmFinal
     Private Sub btnPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPause.Click
         ' Static keeps the count for the life of the form and nothing resets it, so the fourth
         ' and sixth presses each happen only once.
-        Static mlngPauseCount As Int32 = 0
+        Static intPauseCount As Int32 = 0
         Dim DialogValue As DialogResult
 
         Me.tmrTimer.Stop()
-        mlngPauseCount = mlngPauseCount + 1
+        intPauseCount = intPauseCount + 1
 
-        If mlngPauseCount = 4 Then
+        If intPauseCount = 4 Then
             MessageBox.Show("Quit Clicking Pause!", "Cheater!", MessageBoxButtons.OK)
             ' The fourth press adds five cans to the counter, so 7 becomes 12.
             Me.lblAnswer.Text = CStr(CDbl(Me.lblAnswer.Text) + 5)
         End If
 
-        If mlngPauseCount = 6 Then
+        If intPauseCount = 6 Then
             ' Abort, Retry and Ignore all end the program.
             DialogValue = MessageBox.Show("Alright Punk, Thats It!", "I Own You", MessageBoxButtons.AbortRetryIgnore)
         End If
